@@ -1,0 +1,70 @@
+Namespace Reports
+Partial Public Class 計画書_第5面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_非住宅部分の床面積_新築_床面積 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label11 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_基準省令附則第3条の適用の有無_基準省令附則第３条の適用有 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_基準省令附則第3条の適用の有無_無 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label13 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line11 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label102 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line17 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label108 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_基準省令附則第3条の適用の有無_基準省令附則第３条の適用有_竣工年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_備考 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_基準一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label47 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_許可_認定等_法令 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Shape3 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape4 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line6 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号ロの基準 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label10 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_設計一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_BEI As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label16 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果_テキスト As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label23 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label24 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分の用途_区分_1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label25 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分の用途_概要_2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label26 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分の用途_区分_2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分の用途_概要_3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分の用途_区分_3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label29 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分の用途_概要_4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分の用途_区分_4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label31 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分の用途_概要_5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label32 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分の用途_区分_5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label33 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label34 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

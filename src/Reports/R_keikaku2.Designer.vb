@@ -1,0 +1,73 @@
+Namespace Reports
+Partial Public Class 計画書_第2面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents TextBox_その他の設計者_設計者_3_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents PageBreak2 As GrapeCity.ActiveReports.SectionReportModel.PageBreak
+    Private WithEvents TextBox_設計者_電話番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_所在地 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_郵便番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_建築士事務所名_事務所名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_資格_登録先 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_建築士事務所名_登録先 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label16 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label41 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label42 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label43 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label44 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label45 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_資格_登録先 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label46 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_建築士事務所名_登録先 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_1_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label56 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label57 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label58 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label59 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label60 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label69 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label70 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_建築士事務所名_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label71 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label72 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_1_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label73 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label74 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label75 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label83 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label84 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label85 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label86 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label87 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label88 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label163 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label164 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label165 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label166 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label167 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label168 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label177 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label178 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label179 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label180 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label181 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_その他の設計者_設計者_2_資格_登録先 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_資格_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_建築士事務所名_登録番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_建築士事務所名_登録先 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_建築士事務所名_事務所名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_その他の設計者_設計者_2_資格_種別 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+End Class
+End Namespace

@@ -1,0 +1,70 @@
+Namespace Reports
+Partial Public Class 計画書_第4面_集約版
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents TextBox_建築物のエネルギー消費性能_住宅部分_一次エネルギー消費量に関する事項_適用した基準_3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label86 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物のエネルギー消費性能_住宅部分_一次エネルギー消費量に関する事項_適用した基準_4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label87 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物のエネルギー消費性能_住宅部分_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label88 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label89 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物のエネルギー消費性能_住宅部分_一次エネルギー消費量に関する事項_適用した基準_1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label90 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物のエネルギー消費性能_住宅部分_一次エネルギー消費量に関する事項_適用した基準_2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label91 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label96 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label97 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label98 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物のエネルギー消費性能_住宅部分_一次エネルギー消費量に関する事項_基準省令第4条第3項に掲げる数値の区分等 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Shape1 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line5 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label92 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label95 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_一次エネルギー消費量集計表_非住宅部分_BEI_基準値 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line7 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line8 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line9 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line10 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line11 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line12 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line13 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_一次エネルギー消費量集計表_住戸部分合計_設計一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_一次エネルギー消費量集計表_住宅共用部_設計一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_一次エネルギー消費量集計表_非住宅部分_設計一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_一次エネルギー消費量集計表_合計_設計一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_一次エネルギー消費量集計表_住戸部分合計_基準一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_一次エネルギー消費量集計表_住宅共用部_基準一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_一次エネルギー消費量集計表_非住宅部分_基準一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_一次エネルギー消費量集計表_合計_基準一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_一次エネルギー消費量集計表_住戸部分合計_BEI As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_一次エネルギー消費量集計表_非住宅部分_BEI As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label93 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label94 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label99 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label100 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label101 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line14 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label102 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Shape2 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line15 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label103 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line16 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line18 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line19 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line20 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line21 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line22 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label104 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label105 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label106 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label107 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label109 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label110 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label111 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label112 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label113 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label114 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label115 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

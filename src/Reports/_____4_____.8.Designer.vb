@@ -1,0 +1,74 @@
+Namespace Reports
+Partial Public Class 計画書_第4面_集約版
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_建築物の床面積_新築_床面積 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line17 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label108 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_備考_備考 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_一次エネルギー消費量集計表_住戸部分_基準一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label47 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_許可_認定等_法令 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Shape3 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape4 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line6 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_一次エネルギー消費量集計表_住戸部分_設計一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_一次エネルギー消費量集計表_住戸部分_BEI As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label16 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label34 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label35 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の床面積_新築_開放部分を除いた部分の床面積 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label36 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label37 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の床面積_増築_全体_床面積 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label38 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label39 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の床面積_増築_増築部分_床面積 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label40 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label41 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の床面積_改築_全体_床面積 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label42 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label43 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の床面積_改築_改築部分_床面積 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label44 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label45 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の床面積_増築_全体_開放部分を除いた部分の床面積 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label46 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label48 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の床面積_増築_増築部分_開放部分を除いた部分の床面積 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label49 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label50 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の床面積_改築_全体_開放部分を除いた部分の床面積 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label51 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label52 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の床面積_改築_改築部分_開放部分を除いた部分の床面積 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label53 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label54 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label55 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label56 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label57 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label58 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label59 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label60 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_非住宅部分の用途 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox_バージョン As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line4 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_建築物の住戸の数 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label31 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class
+End Namespace

@@ -1,0 +1,70 @@
+Namespace Reports
+    Partial Public Class 計画書_第6面
+        Inherits GrapeCity.ActiveReports.SectionReport
+
+        Private WithEvents Label1 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label2 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Line1 As Global.GrapeCity.ActiveReports.SectionReportModel.Line
+        Private WithEvents Label3 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label4 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Line2 As Global.GrapeCity.ActiveReports.SectionReportModel.Line
+        Private WithEvents TextBox_住宅部分の床面積_新築_床面積 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label11 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents TextBox_基準省令附則第4条の適用の有無_有 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label12 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents TextBox_基準省令附則第4条の適用の有無_無 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label13 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label15 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Line11 As Global.GrapeCity.ActiveReports.SectionReportModel.Line
+        Private WithEvents Label102 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Line17 As Global.GrapeCity.ActiveReports.SectionReportModel.Line
+        Private WithEvents Label108 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Line20 As Global.GrapeCity.ActiveReports.SectionReportModel.Line
+        Private WithEvents TextBox_基準省令附則第4条の適用の有無_竣工年月日 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents TextBox_備考 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_基準一次エネルギー消費量 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label47 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents TextBox_許可_認定等_法令 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Shape3 As Global.GrapeCity.ActiveReports.SectionReportModel.Shape
+        Private WithEvents Shape4 As Global.GrapeCity.ActiveReports.SectionReportModel.Shape
+        Private WithEvents Label7 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label8 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label6 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Line6 As Global.GrapeCity.ActiveReports.SectionReportModel.Line
+        Private WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label5 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label9 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label10 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_設計一次エネルギー消費量 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_BEI As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label16 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label17 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label20 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label21 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果_テキスト As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label22 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label23 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents TextBox_建築物の住戸の数 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label25 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label34 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label35 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Textbox_住宅部分の床面積_新築_開放部分を除いた部分の床面積 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label36 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label37 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents TextBox_住宅部分の床面積_増築_全体_床面積 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label38 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label39 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents TextBox_住宅部分の床面積_増築_増築部分_床面積 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label40 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label41 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents TextBox_住宅部分の床面積_改築_全体_床面積 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label42 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label43 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents TextBox_住宅部分の床面積_改築_増築部分_床面積 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Private WithEvents Label44 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents Label45 As Global.GrapeCity.ActiveReports.SectionReportModel.Label
+        Private WithEvents TextBox_住宅部分の床面積_増築_全体_開放部分を除いた部分の床面積 As Global.GrapeCity.ActiveReports.SectionReportModel.TextBox
+    End Class
+End Namespace

@@ -1,0 +1,692 @@
+Namespace Reports
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class 変更計画書_第1面
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    'SectionReport は Dispose をオーバーライドして、コンポーネントの一覧をクリーンアップします。
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'REPORT DESIGNER で必要です。
+    'メモ: 以下のプロシージャは REPORT DESIGNER で必要です。
+    'REPORT DESIGNER を使用して、変更できます。 
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(変更計画書_第1面))
+        Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail
+        Me.Label17 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label3 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label_設計者氏名 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.TextBox_設計者_氏名 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Label_設計者_印 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.TextBox_設計者_会社名 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Label12 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label14 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label15 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label_受付欄_日付 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label18 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label_適合判定通知書番号欄_日付 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label20 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label21 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.TextBox_申請日 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.TextBox_検査機関名_発行者名 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.TextBox_計画書第一面_様式第一 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.TextBox_計画書_確認申請書_建築物_記載内容 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Shape3 = New GrapeCity.ActiveReports.SectionReportModel.Shape
+        Me.Shape4 = New GrapeCity.ActiveReports.SectionReportModel.Shape
+        Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label4 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label5 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付者 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.SubReport_申請者 = New GrapeCity.ActiveReports.SectionReportModel.SubReport
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Label22 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.TextBox_計画変更_変更計画書_計画変更の概要 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.TextBox_設計者_住所 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.TextBox_バージョン = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label_設計者氏名, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_設計者_氏名, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label_設計者_印, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_設計者_会社名, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label_受付欄_日付, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label_適合判定通知書番号欄_日付, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label21, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_申請日, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_検査機関名_発行者名, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_計画書第一面_様式第一, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_計画書_確認申請書_建築物_記載内容, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_計画変更_変更計画書_適合判定通知書交付者, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_計画変更_変更計画書_適合判定通知書番号, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label22, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_計画変更_変更計画書_計画変更の概要, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_設計者_住所, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox_バージョン, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label17, Me.Label2, Me.Label3, Me.Label_設計者氏名, Me.TextBox_設計者_氏名, Me.Label_設計者_印, Me.TextBox_設計者_会社名, Me.Label12, Me.Label14, Me.Label15, Me.Label_受付欄_日付, Me.Label18, Me.Label_適合判定通知書番号欄_日付, Me.Label20, Me.Label21, Me.TextBox_申請日, Me.TextBox_検査機関名_発行者名, Me.TextBox_計画書第一面_様式第一, Me.TextBox_計画書_確認申請書_建築物_記載内容, Me.Shape3, Me.Shape4, Me.Label6, Me.Label1, Me.Label4, Me.Label5, Me.Label7, Me.Label8, Me.Label9, Me.TextBox_計画変更_変更計画書_適合判定通知書交付者, Me.SubReport_申請者, Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日, Me.TextBox_計画変更_変更計画書_適合判定通知書番号, Me.Label22, Me.TextBox_計画変更_変更計画書_計画変更の概要, Me.TextBox_設計者_住所, Me.TextBox_バージョン})
+        Me.Detail.Height = 11.61417!
+        Me.Detail.Name = "Detail"
+        '
+        'Label17
+        '
+        Me.Label17.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label17.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label17.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label17.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label17.Height = 0.3149606!
+        Me.Label17.HyperLink = Nothing
+        Me.Label17.Left = 0.5905512!
+        Me.Label17.MultiLine = False
+        Me.Label17.Name = "Label17"
+        Me.Label17.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: left; vertical-align: middle; ddo-ch" & _
+            "ar-set: 128"
+        Me.Label17.Text = " 第 FENLANIX-　 　　　　 　　　　　　　-E5 号"
+        Me.Label17.Top = 9.653544!
+        Me.Label17.Width = 2.999213!
+        '
+        'Label2
+        '
+        Me.Label2.Height = 0.2795672!
+        Me.Label2.HyperLink = Nothing
+        Me.Label2.Left = 3.149606!
+        Me.Label2.Name = "Label2"
+        Me.Label2.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; font-weight: normal; text-align: center; verti" & _
+            "cal-align: middle; ddo-char-set: 128"
+        Me.Label2.Text = "（第一面）"
+        Me.Label2.Top = 0.8661417!
+        Me.Label2.Width = 1.968504!
+        '
+        'Label3
+        '
+        Me.Label3.Height = 0.2!
+        Me.Label3.HyperLink = Nothing
+        Me.Label3.Left = 3.149606!
+        Me.Label3.Name = "Label3"
+        Me.Label3.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: center; vertical-align: middle; dd" & _
+            "o-char-set: 128"
+        Me.Label3.Text = "変更計画書"
+        Me.Label3.Top = 1.259843!
+        Me.Label3.Width = 1.968504!
+        '
+        'Label_設計者氏名
+        '
+        Me.Label_設計者氏名.Height = 0.2000003!
+        Me.Label_設計者氏名.HyperLink = Nothing
+        Me.Label_設計者氏名.Left = 0.614567!
+        Me.Label_設計者氏名.Name = "Label_設計者氏名"
+        Me.Label_設計者氏名.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; vertical-align: middle; ddo-char-set: 128"
+        Me.Label_設計者氏名.Text = "設計者氏名"
+        Me.Label_設計者氏名.Top = 5.338583!
+        Me.Label_設計者氏名.Width = 0.7590551!
+        '
+        'TextBox_設計者_氏名
+        '
+        Me.TextBox_設計者_氏名.CanGrow = False
+        Me.TextBox_設計者_氏名.DataField = "設計者/氏名"
+        Me.TextBox_設計者_氏名.Height = 0.1999998!
+        Me.TextBox_設計者_氏名.Left = 1.381101!
+        Me.TextBox_設計者_氏名.MultiLine = False
+        Me.TextBox_設計者_氏名.Name = "TextBox_設計者_氏名"
+        Me.TextBox_設計者_氏名.Style = "font-family: ＭＳ 明朝; font-size: 8pt; text-align: left; vertical-align: middle; white" & _
+            "-space: nowrap; ddo-char-set: 128"
+        Me.TextBox_設計者_氏名.Text = Nothing
+        Me.TextBox_設計者_氏名.Top = 5.538604!
+        Me.TextBox_設計者_氏名.Width = 6.302756!
+        '
+        'Label_設計者_印
+        '
+        Me.Label_設計者_印.Height = 0.1999998!
+        Me.Label_設計者_印.HyperLink = Nothing
+        Me.Label_設計者_印.Left = 7.645275!
+        Me.Label_設計者_印.Name = "Label_設計者_印"
+        Me.Label_設計者_印.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: center; vertical-align: middle; dd" & _
+            "o-char-set: 128"
+        Me.Label_設計者_印.Text = "印"
+        Me.Label_設計者_印.Top = 5.538602!
+        Me.Label_設計者_印.Visible = False
+        Me.Label_設計者_印.Width = 0.1968504!
+        '
+        'TextBox_設計者_会社名
+        '
+        Me.TextBox_設計者_会社名.CanGrow = False
+        Me.TextBox_設計者_会社名.DataField = "設計者/会社名"
+        Me.TextBox_設計者_会社名.Height = 0.1999998!
+        Me.TextBox_設計者_会社名.Left = 1.381101!
+        Me.TextBox_設計者_会社名.MultiLine = False
+        Me.TextBox_設計者_会社名.Name = "TextBox_設計者_会社名"
+        Me.TextBox_設計者_会社名.Style = "font-family: ＭＳ 明朝; font-size: 8pt; text-align: left; vertical-align: middle; white" & _
+            "-space: nowrap; ddo-char-set: 128"
+        Me.TextBox_設計者_会社名.Text = Nothing
+        Me.TextBox_設計者_会社名.Top = 5.338601!
+        Me.TextBox_設計者_会社名.Width = 6.302756!
+        '
+        'Label12
+        '
+        Me.Label12.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label12.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label12.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label12.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label12.Height = 0.3149606!
+        Me.Label12.HyperLink = Nothing
+        Me.Label12.Left = 0.5929134!
+        Me.Label12.Name = "Label12"
+        Me.Label12.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: center; vertical-align: middle; dd" & _
+            "o-char-set: 128"
+        Me.Label12.Text = "受付欄"
+        Me.Label12.Top = 9.023623!
+        Me.Label12.Width = 2.999213!
+        '
+        'Label14
+        '
+        Me.Label14.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label14.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label14.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label14.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label14.Height = 0.3149606!
+        Me.Label14.HyperLink = Nothing
+        Me.Label14.Left = 6.596851!
+        Me.Label14.Name = "Label14"
+        Me.Label14.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: center; vertical-align: middle; dd" & _
+            "o-char-set: 128"
+        Me.Label14.Text = "決裁欄"
+        Me.Label14.Top = 9.023626!
+        Me.Label14.Width = 1.283071!
+        '
+        'Label15
+        '
+        Me.Label15.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label15.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label15.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label15.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label15.Height = 0.3149606!
+        Me.Label15.HyperLink = Nothing
+        Me.Label15.Left = 3.591945!
+        Me.Label15.Name = "Label15"
+        Me.Label15.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: center; vertical-align: middle; dd" & _
+            "o-char-set: 128"
+        Me.Label15.Text = "適合判定通知書番号欄"
+        Me.Label15.Top = 9.023626!
+        Me.Label15.Width = 3.004725!
+        '
+        'Label_受付欄_日付
+        '
+        Me.Label_受付欄_日付.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label_受付欄_日付.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label_受付欄_日付.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label_受付欄_日付.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label_受付欄_日付.Height = 0.3149606!
+        Me.Label_受付欄_日付.HyperLink = Nothing
+        Me.Label_受付欄_日付.Left = 0.5927333!
+        Me.Label_受付欄_日付.Name = "Label_受付欄_日付"
+        Me.Label_受付欄_日付.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: center; vertical-align: middle; dd" & _
+            "o-char-set: 128"
+        Me.Label_受付欄_日付.Text = "　　 　　年　　　月　　　日"
+        Me.Label_受付欄_日付.Top = 9.338587!
+        Me.Label_受付欄_日付.Width = 2.999213!
+        '
+        'Label18
+        '
+        Me.Label18.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label18.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label18.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label18.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label18.Height = 0.6551145!
+        Me.Label18.HyperLink = Nothing
+        Me.Label18.Left = 0.5929134!
+        Me.Label18.Name = "Label18"
+        Me.Label18.Padding = New GrapeCity.ActiveReports.PaddingEx(0, 5, 0, 0)
+        Me.Label18.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: left; vertical-align: top; ddo-ch" & _
+            "ar-set: 128"
+        Me.Label18.Text = " 係員氏名"
+        Me.Label18.Top = 9.968512!
+        Me.Label18.Width = 2.999213!
+        '
+        'Label_適合判定通知書番号欄_日付
+        '
+        Me.Label_適合判定通知書番号欄_日付.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label_適合判定通知書番号欄_日付.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label_適合判定通知書番号欄_日付.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label_適合判定通知書番号欄_日付.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label_適合判定通知書番号欄_日付.Height = 0.3149606!
+        Me.Label_適合判定通知書番号欄_日付.HyperLink = Nothing
+        Me.Label_適合判定通知書番号欄_日付.Left = 3.591945!
+        Me.Label_適合判定通知書番号欄_日付.Name = "Label_適合判定通知書番号欄_日付"
+        Me.Label_適合判定通知書番号欄_日付.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: center; vertical-align: middle; dd" & _
+            "o-char-set: 128"
+        Me.Label_適合判定通知書番号欄_日付.Text = "　　 　　年　　　月　　　日"
+        Me.Label_適合判定通知書番号欄_日付.Top = 9.338587!
+        Me.Label_適合判定通知書番号欄_日付.Width = 3.004725!
+        '
+        'Label20
+        '
+        Me.Label20.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label20.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label20.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label20.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label20.Height = 0.3149606!
+        Me.Label20.HyperLink = Nothing
+        Me.Label20.Left = 3.591945!
+        Me.Label20.Name = "Label20"
+        Me.Label20.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: left; vertical-align: middle; ddo-" & _
+            "char-set: 128"
+        Me.Label20.Text = " 第 　　　　 　　　 　　　　　　　　　号"
+        Me.Label20.Top = 9.653553!
+        Me.Label20.Width = 3.004725!
+        '
+        'Label21
+        '
+        Me.Label21.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label21.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label21.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label21.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label21.Height = 0.6551145!
+        Me.Label21.HyperLink = Nothing
+        Me.Label21.Left = 3.591945!
+        Me.Label21.Name = "Label21"
+        Me.Label21.Padding = New GrapeCity.ActiveReports.PaddingEx(0, 5, 0, 0)
+        Me.Label21.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: left; vertical-align: top; ddo-ch" & _
+            "ar-set: 128"
+        Me.Label21.Text = " 係員氏名"
+        Me.Label21.Top = 9.968512!
+        Me.Label21.Width = 3.004725!
+        '
+        'TextBox_申請日
+        '
+        Me.TextBox_申請日.CanGrow = False
+        Me.TextBox_申請日.Height = 0.1999998!
+        Me.TextBox_申請日.Left = 5.629921!
+        Me.TextBox_申請日.MultiLine = False
+        Me.TextBox_申請日.Name = "TextBox_申請日"
+        Me.TextBox_申請日.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: right; vertical-align: middle; wh" & _
+            "ite-space: nowrap; ddo-char-set: 128"
+        Me.TextBox_申請日.Text = Nothing
+        Me.TextBox_申請日.Top = 1.574803!
+        Me.TextBox_申請日.Width = 2.229!
+        '
+        'TextBox_検査機関名_発行者名
+        '
+        Me.TextBox_検査機関名_発行者名.CanGrow = False
+        Me.TextBox_検査機関名_発行者名.Height = 0.1999998!
+        Me.TextBox_検査機関名_発行者名.Left = 0.9055118!
+        Me.TextBox_検査機関名_発行者名.MultiLine = False
+        Me.TextBox_検査機関名_発行者名.Name = "TextBox_検査機関名_発行者名"
+        Me.TextBox_検査機関名_発行者名.OutputFormat = resources.GetString("TextBox_検査機関名_発行者名.OutputFormat")
+        Me.TextBox_検査機関名_発行者名.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; vertical-align: middle; white-space: nowrap;" & _
+            " ddo-char-set: 128"
+        Me.TextBox_検査機関名_発行者名.Text = Nothing
+        Me.TextBox_検査機関名_発行者名.Top = 1.811024!
+        Me.TextBox_検査機関名_発行者名.Width = 6.711!
+        '
+        'TextBox_計画書第一面_様式第一
+        '
+        Me.TextBox_計画書第一面_様式第一.Height = 0.3565748!
+        Me.TextBox_計画書第一面_様式第一.Left = 0.5905512!
+        Me.TextBox_計画書第一面_様式第一.Name = "TextBox_計画書第一面_様式第一"
+        Me.TextBox_計画書第一面_様式第一.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: left; vertical-align: middle; dd" & _
+            "o-char-set: 128"
+        Me.TextBox_計画書第一面_様式第一.Text = "様式第二（第四条第一項関係）（日本産業規格Ａ列４番）"
+        Me.TextBox_計画書第一面_様式第一.Top = 0.3937008!
+        Me.TextBox_計画書第一面_様式第一.Width = 5.11811!
+        '
+        'TextBox_計画書_確認申請書_建築物_記載内容
+        '
+        Me.TextBox_計画書_確認申請書_建築物_記載内容.CanGrow = False
+        Me.TextBox_計画書_確認申請書_建築物_記載内容.Height = 0.6145668!
+        Me.TextBox_計画書_確認申請書_建築物_記載内容.Left = 0.5905512!
+        Me.TextBox_計画書_確認申請書_建築物_記載内容.LineSpacing = 1.5!
+        Me.TextBox_計画書_確認申請書_建築物_記載内容.Name = "TextBox_計画書_確認申請書_建築物_記載内容"
+        Me.TextBox_計画書_確認申請書_建築物_記載内容.OutputFormat = resources.GetString("TextBox_計画書_確認申請書_建築物_記載内容.OutputFormat")
+        Me.TextBox_計画書_確認申請書_建築物_記載内容.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; vertical-align: middle; white-space: inherit;" & _
+            " ddo-char-set: 128"
+        Me.TextBox_計画書_確認申請書_建築物_記載内容.Text = "  建築物のエネルギー消費性能の向上等に関する法律第11条第２項（同法第14条第２項において" & _
+            "読み替えて適用する場合を含む。）の規定により、変更後の建築物エネルギー消費性能確保計画を提出しま" & _
+            "す。この計画書及び添付図書に記載の事項は、事実に相違ありません。"
+        Me.TextBox_計画書_確認申請書_建築物_記載内容.Top = 5.984252!
+        Me.TextBox_計画書_確認申請書_建築物_記載内容.Width = 7.259449!
+        '
+        'Shape3
+        '
+        Me.Shape3.Height = 0.3937008!
+        Me.Shape3.Left = 0!
+        Me.Shape3.Name = "Shape3"
+        Me.Shape3.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!, Nothing, Nothing, Nothing, Nothing)
+        Me.Shape3.Top = 0!
+        Me.Shape3.Visible = False
+        Me.Shape3.Width = 0.5905512!
+        '
+        'Shape4
+        '
+        Me.Shape4.Height = 0.3937008!
+        Me.Shape4.Left = 7.874016!
+        Me.Shape4.Name = "Shape4"
+        Me.Shape4.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!, Nothing, Nothing, Nothing, Nothing)
+        Me.Shape4.Top = 11.22047!
+        Me.Shape4.Visible = False
+        Me.Shape4.Width = 0.3937008!
+        '
+        'Label6
+        '
+        Me.Label6.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label6.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label6.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label6.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label6.Height = 1.285033!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 6.59667!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: center; vertical-align: middle; dd" & _
+            "o-char-set: 128"
+        Me.Label6.Text = ""
+        Me.Label6.Top = 9.338587!
+        Me.Label6.Width = 1.283071!
+        '
+        'Label1
+        '
+        Me.Label1.Height = 0.2!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 0.5929136!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt"
+        Me.Label1.Text = "（本欄には記入しないでください。）"
+        Me.Label1.Top = 8.812997!
+        Me.Label1.Width = 2.635433!
+        '
+        'Label4
+        '
+        Me.Label4.Height = 0.7629861!
+        Me.Label4.HyperLink = Nothing
+        Me.Label4.Left = 0.5927333!
+        Me.Label4.LineSpacing = 1.0!
+        Me.Label4.Name = "Label4"
+        Me.Label4.Style = "font-family: ＭＳ 明朝; font-size: 9.5pt"
+        Me.Label4.Text = "（注意）" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "1. 第二面から第五面までとして別記様式第一の第二面から第五面までに記載すべき事項を記載し" & _
+            "た書類を添えてください。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "2. 別記様式第一の（注意）に準じて記入してください。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label4.Top = 10.68898!
+        Me.Label4.Width = 7.362205!
+        '
+        'Label5
+        '
+        Me.Label5.Height = 0.2!
+        Me.Label5.HyperLink = Nothing
+        Me.Label5.Left = 0.5625985!
+        Me.Label5.Name = "Label5"
+        Me.Label5.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt"
+        Me.Label5.Text = "【計画を変更する建築物の直前の建築物エネルギー消費性能適合性判定】"
+        Me.Label5.Top = 6.930709!
+        Me.Label5.Width = 5.677166!
+        '
+        'Label7
+        '
+        Me.Label7.Height = 0.2!
+        Me.Label7.HyperLink = Nothing
+        Me.Label7.Left = 0.5625985!
+        Me.Label7.Name = "Label7"
+        Me.Label7.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt"
+        Me.Label7.Text = "【適合判定通知書番号】"
+        Me.Label7.Top = 7.172836!
+        Me.Label7.Width = 1.812598!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.2!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 0.5625985!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt"
+        Me.Label8.Text = "【適合判定通知書交付年月日】"
+        Me.Label8.Top = 7.409055!
+        Me.Label8.Width = 2.128346!
+        '
+        'Label9
+        '
+        Me.Label9.Height = 0.2!
+        Me.Label9.HyperLink = Nothing
+        Me.Label9.Left = 0.5625985!
+        Me.Label9.Name = "Label9"
+        Me.Label9.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt"
+        Me.Label9.Text = "【適合判定通知書交付者】"
+        Me.Label9.Top = 7.645275!
+        Me.Label9.Width = 1.909449!
+        '
+        'TextBox_計画変更_変更計画書_適合判定通知書交付者
+        '
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付者.CanGrow = False
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付者.Height = 0.3047233!
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付者.Left = 2.781892!
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付者.Name = "TextBox_計画変更_変更計画書_適合判定通知書交付者"
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付者.OutputFormat = resources.GetString("TextBox_計画変更_変更計画書_適合判定通知書交付者.OutputFormat")
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付者.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; vertical-align: top; white-space: inherit; dd" & _
+            "o-char-set: 128; ddo-wrap-mode: inherit"
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付者.Text = Nothing
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付者.Top = 7.645275!
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付者.Width = 5.122045!
+        '
+        'SubReport_申請者
+        '
+        Me.SubReport_申請者.CloseBorder = False
+        Me.SubReport_申請者.Height = 3.149606!
+        Me.SubReport_申請者.Left = 0!
+        Me.SubReport_申請者.Name = "SubReport_申請者"
+        Me.SubReport_申請者.Report = Nothing
+        Me.SubReport_申請者.ReportName = "SubReport_申請者"
+        Me.SubReport_申請者.Top = 2.086614!
+        Me.SubReport_申請者.Width = 8.268!
+        '
+        'TextBox_計画変更_変更計画書_適合判定通知書交付年月日
+        '
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日.CanGrow = False
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日.Height = 0.1999998!
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日.Left = 2.78189!
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日.MultiLine = False
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日.Name = "TextBox_計画変更_変更計画書_適合判定通知書交付年月日"
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日.OutputFormat = resources.GetString("TextBox_計画変更_変更計画書_適合判定通知書交付年月日.OutputFormat")
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; vertical-align: middle; white-space: nowrap; d" & _
+            "do-char-set: 128"
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日.Text = Nothing
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日.Top = 7.409055!
+        Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日.Width = 4.914174!
+        '
+        'TextBox_計画変更_変更計画書_適合判定通知書番号
+        '
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号.CanGrow = False
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号.DataField = "計画変更_変更計画書/適合判定通知書番号"
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号.Height = 0.1999998!
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号.Left = 2.78189!
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号.MultiLine = False
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号.Name = "TextBox_計画変更_変更計画書_適合判定通知書番号"
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号.OutputFormat = resources.GetString("TextBox_計画変更_変更計画書_適合判定通知書番号.OutputFormat")
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; vertical-align: middle; white-space: nowrap; d" & _
+            "do-char-set: 128"
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号.Text = Nothing
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号.Top = 7.172836!
+        Me.TextBox_計画変更_変更計画書_適合判定通知書番号.Width = 4.914174!
+        '
+        'Label22
+        '
+        Me.Label22.Height = 0.2!
+        Me.Label22.HyperLink = Nothing
+        Me.Label22.Left = 0.5513942!
+        Me.Label22.Name = "Label22"
+        Me.Label22.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt"
+        Me.Label22.Text = "【計画変更の概要】"
+        Me.Label22.Top = 7.951188!
+        Me.Label22.Width = 1.472047!
+        '
+        'TextBox_計画変更_変更計画書_計画変更の概要
+        '
+        Me.TextBox_計画変更_変更計画書_計画変更の概要.CanGrow = False
+        Me.TextBox_計画変更_変更計画書_計画変更の概要.DataField = "計画変更_変更計画書/計画変更の概要"
+        Me.TextBox_計画変更_変更計画書_計画変更の概要.Height = 0.4811029!
+        Me.TextBox_計画変更_変更計画書_計画変更の概要.Left = 0.5929134!
+        Me.TextBox_計画変更_変更計画書_計画変更の概要.Name = "TextBox_計画変更_変更計画書_計画変更の概要"
+        Me.TextBox_計画変更_変更計画書_計画変更の概要.OutputFormat = resources.GetString("TextBox_計画変更_変更計画書_計画変更の概要.OutputFormat")
+        Me.TextBox_計画変更_変更計画書_計画変更の概要.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; vertical-align: top; white-space: nowrap; ddo" & _
+            "-char-set: 128; ddo-wrap-mode: nowrap"
+        Me.TextBox_計画変更_変更計画書_計画変更の概要.Text = Nothing
+        Me.TextBox_計画変更_変更計画書_計画変更の概要.Top = 8.169298!
+        Me.TextBox_計画変更_変更計画書_計画変更の概要.Width = 7.311024!
+        '
+        'TextBox_設計者_住所
+        '
+        Me.TextBox_設計者_住所.CanGrow = False
+        Me.TextBox_設計者_住所.Height = 0.01968504!
+        Me.TextBox_設計者_住所.Left = 1.381102!
+        Me.TextBox_設計者_住所.MultiLine = False
+        Me.TextBox_設計者_住所.Name = "TextBox_設計者_住所"
+        Me.TextBox_設計者_住所.Style = "font-family: ＭＳ 明朝; font-size: 9pt; text-align: left; vertical-align: middle; white" & _
+            "-space: nowrap; ddo-char-set: 128"
+        Me.TextBox_設計者_住所.Text = Nothing
+        Me.TextBox_設計者_住所.Top = 5.318898!
+        Me.TextBox_設計者_住所.Width = 6.302756!
+        '
+        'TextBox_バージョン
+        '
+        Me.TextBox_バージョン.CanGrow = False
+        Me.TextBox_バージョン.Height = 0.1968504!
+        Me.TextBox_バージョン.Left = 5.905512!
+        Me.TextBox_バージョン.MultiLine = False
+        Me.TextBox_バージョン.Name = "TextBox_バージョン"
+        Me.TextBox_バージョン.Style = "font-family: ＭＳ 明朝; font-size: 8.4pt; text-align: right; vertical-align: bottom; wh" & _
+            "ite-space: nowrap; ddo-char-set: 1"
+        Me.TextBox_バージョン.Text = Nothing
+        Me.TextBox_バージョン.Top = 0.1968504!
+        Me.TextBox_バージョン.Width = 1.968504!
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Height = 0!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Height = 0!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        '変更計画書_第1面
+        '
+        Me.MasterReport = False
+        Me.PageSettings.DefaultPaperSize = False
+        Me.PageSettings.Margins.Bottom = 0!
+        Me.PageSettings.Margins.Left = 0!
+        Me.PageSettings.Margins.Right = 0!
+        Me.PageSettings.Margins.Top = 0!
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Portrait
+        Me.PageSettings.PaperHeight = 11.69291!
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.PageSettings.PaperWidth = 8.267716!
+        Me.PrintWidth = 8.26811!
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.PageFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-style: normal; text-decoration: n" & _
+                    "one; font-weight: normal; font-size: 10pt; color: Black; font-family: MS UI Gothi" & _
+                    "c; ddo-char-set: 128", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 14pt; font-weight: bold", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label_設計者氏名, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_設計者_氏名, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label_設計者_印, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_設計者_会社名, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label_受付欄_日付, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label_適合判定通知書番号欄_日付, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_申請日, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_検査機関名_発行者名, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_計画書第一面_様式第一, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_計画書_確認申請書_建築物_記載内容, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_計画変更_変更計画書_適合判定通知書交付者, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_計画変更_変更計画書_適合判定通知書交付年月日, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_計画変更_変更計画書_適合判定通知書番号, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_計画変更_変更計画書_計画変更の概要, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_設計者_住所, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox_バージョン, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label_受付欄_日付 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label_適合判定通知書番号欄_日付 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_申請日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_検査機関名_発行者名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_計画書第一面_様式第一 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_計画書_確認申請書_建築物_記載内容 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Shape3 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape4 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label_設計者氏名 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_氏名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label_設計者_印 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_設計者_会社名 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_計画変更_変更計画書_適合判定通知書交付者 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents SubReport_申請者 As GrapeCity.ActiveReports.SectionReportModel.SubReport
+    Private WithEvents TextBox_計画変更_変更計画書_適合判定通知書交付年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_計画変更_変更計画書_適合判定通知書番号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox_計画変更_変更計画書_計画変更の概要 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_設計者_住所 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox_バージョン As GrapeCity.ActiveReports.SectionReportModel.TextBox
+End Class
+End Namespace

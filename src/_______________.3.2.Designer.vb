@@ -1,0 +1,49 @@
+Partial Class 申請書作成画面_計画書_第五面
+    Inherits JALMETRO.MasterUserControl
+
+    Friend WithEvents Label_非住宅部分の床面積_改築_改築部分_床面積 As NormalLabel
+    Friend WithEvents TextBox_非住宅部分の床面積_改築_全体_床面積 As NumberTextBox
+    Friend WithEvents Label_非住宅部分の床面積_改築_全体_床面積 As NormalLabel
+    Friend WithEvents TextBox_非住宅部分の床面積_増築_増築部分_床面積 As NumberTextBox
+    Friend WithEvents Label_非住宅部分の床面積_増築_増築部分_床面積 As NormalLabel
+    Friend WithEvents TextBox_非住宅部分の床面積_増築_全体_床面積 As NumberTextBox
+    Friend WithEvents Label_非住宅部分の床面積_増築_全体_床面積 As NormalLabel
+    Friend WithEvents Label_非住宅部分の床面積_増築 As NormalLabel
+    Friend WithEvents Label_非住宅部分の床面積_増築部分_1 As NormalLabel
+    Friend WithEvents Label_非住宅部分の床面積_全体_1 As NormalLabel
+    Friend WithEvents Label_非住宅部分の床面積_改築部分_2 As NormalLabel
+    Friend WithEvents Label_非住宅部分の床面積_全体_2 As NormalLabel
+    Friend WithEvents Label_非住宅部分の床面積_改築 As NormalLabel
+    Friend WithEvents TableLayoutPanel_非住宅部分のエネルギー消費性能 As TableLayoutPanel
+    Friend WithEvents Label_非住宅部分のエネルギー消費性能 As NormalLabel
+    Friend WithEvents Panel_非住宅部分のエネルギー消費性能 As Panel
+    Friend WithEvents Label_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_設計一次エネルギー消費量 As NormalLabel
+    Friend WithEvents Label_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_基準一次エネルギー消費量 As NormalLabel
+    Friend WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_BEI As NumberTextBox
+    Friend WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_設計一次エネルギー消費量 As NumberTextBox
+    Friend WithEvents Label_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_設計一次エネルギー消費量_単位 As NormalLabel
+    Friend WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_基準一次エネルギー消費量 As NumberTextBox
+    Friend WithEvents Label_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_基準一次エネルギー消費量_単位 As NormalLabel
+    Friend WithEvents RadioButton_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号ロの基準 As NormalRadioButton
+    Friend WithEvents RadioButton_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準 As NormalRadioButton
+    Friend WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果 As NormalTextBox
+    Friend WithEvents Label_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_BEI As NormalLabel
+    Friend WithEvents RadioButton_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果 As NormalRadioButton
+    Friend WithEvents Label_非住宅部分の用途_区分_1 As NormalLabel
+    Friend WithEvents Label_非住宅部分の用途_区分_5 As NormalLabel
+    Friend WithEvents Label_非住宅部分の用途_区分_4 As NormalLabel
+    Friend WithEvents Label_非住宅部分の用途_区分_3 As NormalLabel
+    Friend WithEvents Label_非住宅部分の用途_区分_2 As NormalLabel
+    Friend WithEvents Label_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号ロの基準_BEI As NormalLabel
+    Friend WithEvents TextBox_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号ロの基準_BEI As NumberTextBox
+    Friend WithEvents Label_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項 As NormalLabel
+    Friend WithEvents Label_基準省令附則第3条の適用の有無_基準省令附則第３条の適用有_説明 As NormalLabel
+    Friend WithEvents Label_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果_説明 As NormalLabel
+    Friend WithEvents Label_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号ロの基準_説明 As NormalLabel
+    Friend WithEvents Label_非住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第1号イの基準_説明 As NormalLabel
+    Friend WithEvents JapaneseCalendarControl_基準省令附則第3条の適用の有無_令和４年改正基準省令附則第２項の適用有_竣工年月日 As JapaneseCalendarControl
+    Friend WithEvents RadioButton_基準省令附則第3条の適用の有無_令和４年改正基準省令附則第２項の適用有 As NormalRadioButton
+    Friend WithEvents Label_基準省令附則第3条の適用の有無_令和４年改正基準省令附則第２項の適用有_竣工年月日 As NormalLabel
+    Friend WithEvents Label_基準省令附則第3条の適用の有無_令和４年改正基準省令附則第２項の適用有_説明 As NormalLabel
+    Friend WithEvents Label_基準省令附則第3条の適用の有無_令和４年改正基準省令附則第２項の適用有_注意 As NormalLabel
+End Class

@@ -1,0 +1,35 @@
+Partial Class 申請書作成画面_計画書_第六面
+    Inherits MasterUserControl
+
+    Friend WithEvents Label_基準省令附則第4条の適用の有無_竣工年月日 As NormalLabel
+    Friend WithEvents Panel_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_国土交通大臣が認める方法及びその結果 As NormalTextBox
+    Friend WithEvents RadioButton_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_基準省令附則第4条第1項の規定による適用除外 As NormalRadioButton
+    Friend WithEvents RadioButton_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_国土交通大臣が認める方法及びその結果 As NormalRadioButton
+    Friend WithEvents RadioButton_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_基準省令第1条第1項第2号イ_3_の基準 As NormalRadioButton
+    Friend WithEvents Label_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項 As NormalLabel
+    Friend WithEvents RadioButton_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_基準省令第1条第1項第2号イ_2_の基準 As NormalRadioButton
+    Friend WithEvents RadioButton_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_基準省令第1条第1項第2号イ_1_の基準 As NormalRadioButton
+    Friend WithEvents Panel_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項 As System.Windows.Forms.Panel
+    Friend WithEvents Label_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_基準省令第4条第3項に掲げる数値の区分 As NormalLabel
+    Friend WithEvents RadioButton_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_3_の基準 As NormalRadioButton
+    Friend WithEvents Label_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準_BEI As NormalLabel
+    Friend WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準_BEI As NumberTextBox
+    Friend WithEvents Label_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_基準一次エネルギー消費量 As NormalLabel
+    Friend WithEvents Label_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項 As NormalLabel
+    Friend WithEvents RadioButton_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準 As NormalRadioButton
+    Friend WithEvents Label_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_設計一次エネルギー消費量 As NormalLabel
+    Friend WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_設計一次エネルギー消費量 As NumberTextBox
+    Friend WithEvents Label_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_設計一次エネルギー消費量_単位 As NormalLabel
+    Friend WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_基準一次エネルギー消費量 As NumberTextBox
+    Friend WithEvents Label_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_基準一次エネルギー消費量_単位 As NormalLabel
+    Friend WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果 As NormalTextBox
+    Friend WithEvents Label_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_BEI As NormalLabel
+    Friend WithEvents RadioButton_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果 As NormalRadioButton
+    Friend WithEvents RadioButton_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準 As NormalRadioButton
+    Friend WithEvents TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_BEI As NumberTextBox
+    Friend WithEvents Panel_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準_基準省令第4条第3項に掲げる数値の区分 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準_基準省令第4条第3項に掲げる数値の区分_第2号 As NormalRadioButton
+    Friend WithEvents RadioButton_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準_基準省令第4条第3項に掲げる数値の区分_第1号 As NormalRadioButton
+    Friend WithEvents Label_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準_基準省令第4条第3項に掲げる数値の区分 As NormalLabel
+End Class

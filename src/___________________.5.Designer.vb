@@ -1,0 +1,55 @@
+Partial Class 申請書作成画面_計画書_第四面_集約版
+    Inherits JALMETRO.MasterUserControl
+
+    Friend WithEvents TabControl As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage_建築物に関する事項 As System.Windows.Forms.TabPage
+    Friend WithEvents FlowLayoutPanel_建築物に関する事項 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Label_備考 As NormalLabel
+    Friend WithEvents TextBox_備考_備考 As NormalTextBox
+    Friend WithEvents Label_非住宅部分の用途 As NormalLabel
+    Friend WithEvents TableLayoutPanel_非住宅部分の用途 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Button_プレビュー As NormalButton
+    Friend WithEvents Panel_非住宅部分の用途_区分_3 As System.Windows.Forms.Panel
+    Friend WithEvents Button_非住宅部分の用途_区分_3 As NormalButton
+    Friend WithEvents Label_非住宅部分の用途_区分_3_ヘッダー As NormalLabel
+    Friend WithEvents Panel_非住宅部分の用途_概要_1 As System.Windows.Forms.Panel
+    Friend WithEvents Button_非住宅部分の用途_区分_1 As NormalButton
+    Friend WithEvents Label_非住宅部分の用途_区分_1_ヘッダー As NormalLabel
+    Friend WithEvents Panel_非住宅部分の用途_区分_2 As System.Windows.Forms.Panel
+    Friend WithEvents Button_非住宅部分の用途_区分_2 As NormalButton
+    Friend WithEvents Label_非住宅部分の用途_区分_2_ヘッダー As NormalLabel
+    Friend WithEvents TextBox_非住宅部分の用途_概要_1 As NormalTextBox
+    Friend WithEvents TextBox_非住宅部分の用途_概要_3 As NormalTextBox
+    Friend WithEvents TextBox_非住宅部分の用途_概要_2 As NormalTextBox
+    Friend WithEvents TableLayoutPanel_建築物の床面積 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label_建築物の床面積 As NormalLabel
+    Friend WithEvents TableLayoutPanel_建築物のエネルギー消費性能 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label_非住宅部分の用途_区分_1 As NormalLabel
+    Friend WithEvents Label_非住宅部分の用途_区分_3 As NormalLabel
+    Friend WithEvents Label_非住宅部分の用途_区分_2 As NormalLabel
+    Friend WithEvents TableLayoutPanel_建築物の住戸の数 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label_建築物の住戸の数 As NormalLabel
+    Friend WithEvents Panel_建築物の住戸の数 As System.Windows.Forms.Panel
+    Friend WithEvents Label_建築物の住戸の数_戸 As NormalLabel
+    Friend WithEvents Label_建築物の住戸の数_建築物全体 As NormalLabel
+    Friend WithEvents Button_第五面を作成 As NormalButton
+    Friend WithEvents TextBox_建築物の住戸の数 As NumberTextBox
+    Friend WithEvents Label_建築物のエネルギー消費性能 As NormalLabel
+    Friend WithEvents Panel_建築物のエネルギー消費性能 As System.Windows.Forms.Panel
+    Friend WithEvents Panel_建築物のエネルギー消費性能_建築物の用途 As System.Windows.Forms.Panel
+    Friend WithEvents Panel_建築物のエネルギー消費性能_適用した基準 As System.Windows.Forms.Panel
+    Friend WithEvents Panel_建築物のエネルギー消費性能_非住宅部分 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton_建築物のエネルギー消費性能_非住宅部分_適用した基準_2 As NormalRadioButton
+    Friend WithEvents RadioButton_建築物のエネルギー消費性能_非住宅部分_適用した基準_1 As NormalRadioButton
+    Friend WithEvents TextBox_建築物のエネルギー消費性能_非住宅部分_国土交通大臣が認める方法及びその結果 As NormalTextBox
+    Friend WithEvents RadioButton_建築物のエネルギー消費性能_非住宅部分_適用した基準_4 As NormalRadioButton
+    Friend WithEvents RadioButton_建築物のエネルギー消費性能_非住宅部分_適用した基準_3 As NormalRadioButton
+    Friend WithEvents Label_建築物のエネルギー消費性能_非住宅部分 As NormalLabel
+    Friend WithEvents Label__建築物のエネルギー消費性能_適用した基準 As NormalLabel
+    Friend WithEvents RadioButton_建築物の用途_共同住宅等 As NormalRadioButton
+    Friend WithEvents RadioButton_建築物の用途_一戸建ての住宅 As NormalRadioButton
+    Friend WithEvents RadioButton_建築物の用途_複合建築物 As NormalRadioButton
+    Friend WithEvents RadioButton_建築物の用途_非住宅建築物 As NormalRadioButton
+    Friend WithEvents Label__建築物のエネルギー消費性能_建築物の用途 As NormalLabel
+    Friend WithEvents RadioButton_建築物のエネルギー消費性能_非住宅部分_モデル建物法_2 As NormalRadioButton
+End Class
