@@ -7,8 +7,8 @@ Public Class ExcelLibrary
 
     Public Function CanUseExcel() As Boolean
 
-        ' This only checks that the Excel ProgID is registered. It does not start Excel.
-        If Type.GetTypeFromProgID("Excel.Application") Is Nothing = False Then
+        ' This only checks that the Excel interop Application class loads. It does not start Excel.
+        If Type.GetType("Microsoft.Office.Interop.Excel.Application, Microsoft.Office.Interop.Excel") Is Nothing = False Then
             Return True
         Else
             Return False

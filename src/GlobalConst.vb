@@ -18,6 +18,22 @@ Public Class GlobalConst
         ''' <summary>計画通知</summary>
         計画通知 = 2
     End Enum
+    '''<summary>判定区分 (表紙_申請者の見出し)</summary>
+    Enum JudgeType As Integer
+        '''<summary>通常</summary>
+        申請 = 判定区分.通常
+        '''<summary>計画通知</summary>
+        届出 = 判定区分.計画通知
+    End Enum
+    '''<summary>申請書種別 (表紙_申請者の見出し)</summary>
+    Enum RequestType As Integer
+        '''<summary>計画書</summary>
+        雇用 = 申請書種別.計画書
+        '''<summary>変更計画書</summary>
+        喪失 = 申請書種別.変更計画書
+        '''<summary>軽微変更該当証明申請書</summary>
+        賃金 = 申請書種別.軽微変更該当証明申請書
+    End Enum
     ''' <summary>
     ''' No explicit values are given, so 建築主 is 0 and 代理者_設計者 is 1. Reordering the members changes
     ''' the stored numbers.

@@ -157,9 +157,9 @@ Partial Public Class 申請書作成画面_計画書_第四面_集約版
             ' 画面情報をクラスに格納
             Save_建築物に関する事項()
 
-            ' GetReport is passed as a delegate; whoever handles Preview supplies the file path it
-            ' reads.
-            RaiseEvent Preview(AddressOf GetReport)
+            ' GetReport is passed as a delegate; whoever is set as Event_Preview supplies the file path
+            ' it reads.
+            If Event_Preview IsNot Nothing Then Event_Preview.Invoke(AddressOf GetReport)
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
         End Try

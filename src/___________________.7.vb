@@ -212,7 +212,7 @@ Public Class 申請書作成画面_計画書_第五面_集約版
     ''' <param name="sender">イベントの発生元</param>
     ''' <param name="e">イベントの発生時のオブジェクト</param>
     ''' <remarks></remarks>
-    Private Sub DataGridView_住戸選択_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView_住戸選択.CellClick, DataGridView_住戸選択.CellClick
+    Private Sub DataGridView_住戸選択_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView_住戸選択.CellClick
         Try
             If e.RowIndex < 0 Then Exit Sub
             If e.ColumnIndex = Me.DataGridView_住戸選択.Columns(Me.Column_住戸選択_概要.Name).Index Then

@@ -7,6 +7,13 @@ Namespace Entity
 Public Class 申請書_計画書
     Implements 申請書
 
+    ''' <summary>判定区分・申請書種別の値 (GlobalConst.判定区分 / GlobalConst.申請書種別)</summary>
+    Public Const 判定区分_計画書 As Integer = GlobalConst.判定区分.通常
+    Public Const 判定区分_通知書 As Integer = GlobalConst.判定区分.計画通知
+    Public Const 申請書種別_計画書 As Integer = GlobalConst.申請書種別.計画書
+    Public Const 申請書種別_変更計画書 As Integer = GlobalConst.申請書種別.変更計画書
+    Public Const 申請書種別_軽微変更該当証明申請書 As Integer = GlobalConst.申請書種別.軽微変更該当証明申請書
+
     ''' <summary>
     ''' All three parts are created here so the read-through properties work on a new instance.
     ''' Setting any of them to Nothing makes those getters throw NullReferenceException.

@@ -2,30 +2,6 @@ Namespace Reports
 Partial Public Class 計画書_第6面
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property TextBox_基準省令附則第4条の適用の有無_有 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_基準省令附則第4条の適用の有無_無 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_基準省令附則第4条の適用の有無_竣工年月日 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_基準一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_設計一次エネルギー消費量 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_BEI As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_国土交通大臣が認める方法及びその結果_テキスト As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_基準省令附則第2条の適用の有無_有 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_基準省令附則第2条の適用の有無_無 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_基準省令第1条第1項第2号イ_3_の基準 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_国土交通大臣が認める方法及びその結果 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_国土交通大臣が認める方法及びその結果_テキスト As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_基準省令附則第4条第1項の規定による適用除外 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_基準省令第1条第1項第2号イ_1_の基準 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_外壁_窓等を通しての熱の損失の防止に関する事項_基準省令第1条第1項第2号イ_2_の基準 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_3_の基準 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_基準省令第4条第3項に掲げる数値の区分_第1号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_1_の基準_基準省令第4条第3項に掲げる数値の区分_第2号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準_基準省令第4条第3項に掲げる数値の区分_第1号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準_基準省令第4条第3項に掲げる数値の区分_第2号 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property TextBox_住宅部分のエネルギー消費性能_一次エネルギー消費量に関する事項_基準省令第1条第1項第2号ロ_2_の基準_BEI As GrapeCity.ActiveReports.SectionReportModel.TextBox
 #Region "レポートデザイナーで設定された項目"
     Private WithEvents Label92 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label93 As GrapeCity.ActiveReports.SectionReportModel.Label

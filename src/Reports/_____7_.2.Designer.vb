@@ -1,5 +1,5 @@
 Namespace Reports
-Partial Class 計画書_第7面
+Partial Class 計画書_第5面_集約版
     Inherits GrapeCity.ActiveReports.SectionReport
 
     Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label

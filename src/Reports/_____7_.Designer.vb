@@ -1,11 +1,11 @@
 Namespace Reports
-Partial Public Class 計画書_第7面
+Partial Public Class 計画書_第5面_集約版
     Inherits GrapeCity.ActiveReports.SectionReport
 
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(計画書_第7面))
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(計画書_第5面_集約版))
         Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader
         Me.Shape3 = New GrapeCity.ActiveReports.SectionReportModel.Shape
         Me.TextBox_バージョン = New GrapeCity.ActiveReports.SectionReportModel.TextBox

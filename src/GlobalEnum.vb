@@ -1,0 +1,22 @@
+''' <summary>
+''' グローバル列挙型クラス
+''' </summary>
+Public Class GlobalEnum
+    ''' <summary>
+    ''' 申請書作成画面のメニューボタンのイベントコード. 0 means "no section" to RequestInputControl,
+    ''' so the codes start at 1.
+    ''' </summary>
+    Enum MenuButtonIndex As Integer
+        計画_第一面 = 1
+        計画_第二面
+        計画_第三面
+        計画_第四面
+        計画_第五面
+        計画_注意事項
+        計画_委任状
+        計画_設計内容説明書_住宅
+        計画_設計内容説明書_非住宅通常版
+        計画_設計内容説明書_非住宅詳細版
+        計画_取下げ届
+    End Enum
+End Class

@@ -1,0 +1,7 @@
+''' <summary>
+''' MonthCalendar subclass with no added behaviour, shared like NormalButton.
+''' </summary>
+Public Class NormalMonthCalendar
+    Inherits MonthCalendar
+
+End Class

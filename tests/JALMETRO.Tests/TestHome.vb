@@ -1,0 +1,15 @@
+''' <summary>
+''' Every test of the process shares one AppSettings (its Shared constructor runs once), so the
+''' temporary home that stands for %APPDATA% is made before it is first touched.
+''' </summary>
+Public Module TestHome
+    Public ReadOnly Path As String = Init()
+
+    Private Function Init() As String
+        Dim home = IO.Path.Combine(IO.Path.GetTempPath(), "jalmetro-test-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(home)
+        ' Mono answers SpecialFolder.ApplicationData from XDG_CONFIG_HOME.
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", home)
+        Return home
+    End Function
+End Module
