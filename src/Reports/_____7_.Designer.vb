@@ -208,7 +208,7 @@ Partial Public Class 計画書_第5面_集約版
         Me.Label1.Left = 0!
         Me.Label1.Name = "Label1"
         Me.Label1.Style = "font-family: ＭＳ 明朝; font-size: 10.5pt; text-align: center; ddo-char-set: 128"
-        Me.Label1.Text = "（第七面）"
+        Me.Label1.Text = "（第五面）"
         Me.Label1.Top = 0!
         Me.Label1.Width = 8.34!
         '
