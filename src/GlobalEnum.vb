@@ -4,10 +4,10 @@
 Public Class GlobalEnum
     ''' <summary>
     ''' 申請書作成画面のメニューボタンのイベントコード. 0 means "no section" to RequestInputControl,
-    ''' so the codes start at 1.
+    ''' and after 申請書データ読込 it calls MenuButtonClick(11) for 第一面 and (12) for 第二面.
     ''' </summary>
     Enum MenuButtonIndex As Integer
-        計画_第一面 = 1
+        計画_第一面 = 11
         計画_第二面
         計画_第三面
         計画_第四面

@@ -450,8 +450,8 @@ Public Class ValidateManager
             End If
             ' Must be set before the validators, since every message uses Address.
             ve.Address = CreateElementAddress(ve)
-            ''該当定義のデータ型がNullでないなら型チェック
-            If Not (ve.DataType = String.Empty) Then
+            ''該当定義のデータ型がNullでないなら型チェック (an empty value is left to the required check)
+            If Not (ve.DataType = String.Empty) AndAlso Not String.IsNullOrEmpty(ve.Element.Value) Then
                 AppendMessage(ValidateDataType(ve))
             End If
             ''上限バイト数が定義されている場合
@@ -747,8 +747,7 @@ Public Class ValidateManager
 
     ''' <summary>
     ''' DataType is resolved with Type.GetType, which gives Nothing for names it cannot resolve, and
-    ''' then no message is produced. Integer and Decimal parsing fail on an empty value, so an empty
-    ''' field of those types is reported.
+    ''' then no message is produced. It is called only for a non-empty value.
     ''' </summary>
     Private Function ValidateDataType(ByVal ve As ValidateManager.ValidateElement) As String
         ' データ型、フォーマット検査
@@ -790,7 +789,7 @@ Public Class ValidateManager
                 End If
             End If
         ElseIf Type.GetType(ve.DataType) Is GetType(Boolean) Then
-            ' Only the exact text "1" or "0" passes, so an empty value is reported.
+            ' Only the exact text "1" or "0" passes.
             If ve.Element.Value <> "1" AndAlso ve.Element.Value <> "0" Then
                 Return String.Format("{0}が{1}ではありません。", ve.Address, "Boolean型")
             End If

@@ -91,7 +91,7 @@ Partial Class 入力フォーム_申請者
         Me.TableLayoutPanel_申請者.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.[Single]
         Me.TableLayoutPanel_申請者.ColumnCount = 2
         Me.TableLayoutPanel_申請者.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 200.0!))
-        Me.TableLayoutPanel_申請者.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.TableLayoutPanel_申請者.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 395.0!))
         Me.TableLayoutPanel_申請者.Controls.Add(Me.Panel_氏名, 0, 2)
         Me.TableLayoutPanel_申請者.Controls.Add(Me.Panel_住所, 0, 0)
         Me.TableLayoutPanel_申請者.Controls.Add(Me.Panel_会社名, 0, 1)

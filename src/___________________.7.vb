@@ -361,9 +361,9 @@ Public Class 申請書作成画面_計画書_第五面_集約版
         移動元entity.番号 = 移動元番号 + 移動数
         移動先entity.番号 = 移動元番号
 
-        ' OrderBy on a nullable number puts units with no number first. The list is replaced, not
-        ' reordered in place.
-        Me._申請書_計画書.計画書.第五面 = Me._申請書_計画書.計画書.第五面.OrderBy(Function(p) p.番号).ToList
+        ' Units with no number come first. The list is sorted in place, because the input form holds
+        ' the same list.
+        Me._申請書_計画書.計画書.第五面.Sort(Function(a, b) Nullable.Compare(a.番号, b.番号))
 
         Me.EntityToDataGridView()
 

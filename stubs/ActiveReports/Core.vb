@@ -149,12 +149,17 @@ Namespace GrapeCity.ActiveReports
             Dim header = SectionOf(Of PageHeader)()
             If header IsNot Nothing Then
                 Prepare(header, ds)
-                Snapshot(header, 0, header.Height, PageSettings.Margins.Left, _y)
                 _y += header.Height
             End If
         End Sub
 
         Private Sub EndPage(ds As Data.XMLDataSource)
+            ' The header is recorded when the page is done, so what the page's Detail.Format set
+            ' in header controls (the version text) shows on the first page too.
+            Dim header = SectionOf(Of PageHeader)()
+            If header IsNot Nothing AndAlso _page IsNot Nothing Then
+                Snapshot(header, 0, header.Height, PageSettings.Margins.Left, PageSettings.Margins.Top)
+            End If
             Dim footer = SectionOf(Of PageFooter)()
             If footer IsNot Nothing AndAlso _page IsNot Nothing Then
                 Prepare(footer, ds)

@@ -60,10 +60,10 @@ Namespace GrapeCity.ActiveReports.Document
                 AddHandler pd.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
                         ' The graphics origin is the printable area; the paper edge lies the hard margin
-                        ' (in 1/100 inch) up and left of it.
-                        Dim dpi = e.Graphics.DpiX
-                        PageRenderer.Draw(e.Graphics, Pages(index), dpi,
-                                          -e.PageSettings.HardMarginX * dpi / 100.0F, -e.PageSettings.HardMarginY * e.Graphics.DpiY / 100.0F)
+                        ' (in 1/100 inch) up and left of it. The page is drawn in points: in pixel units
+                        ' Mono's printer graphics place and size text dpi/72 times too large.
+                        PageRenderer.Draw(e.Graphics, Pages(index), 72.0F,
+                                          -e.PageSettings.HardMarginX * 72.0F / 100.0F, -e.PageSettings.HardMarginY * 72.0F / 100.0F, GraphicsUnit.Point)
                         index += 1
                         e.HasMorePages = index < Pages.Count
                     End Sub
@@ -270,12 +270,13 @@ Namespace GrapeCity.ActiveReports.Document
         Friend Const FontFamilyName As String = "IPAGothic"
 
         ''' <summary>
-        ''' Draws the page in device pixels: the paper's top-left corner at pixel (left, top),
-        ''' pxPerInch pixels to the inch.
+        ''' Draws the page in device pixels (or in the given page unit): the paper's top-left corner
+        ''' at (left, top), pxPerInch units to the inch.
         ''' </summary>
-        Friend Sub Draw(g As Graphics, page As Page, pxPerInch As Single, left As Single, top As Single)
+        Friend Sub Draw(g As Graphics, page As Page, pxPerInch As Single, left As Single, top As Single,
+                        Optional unit As GraphicsUnit = GraphicsUnit.Pixel)
             Dim state = g.Save()
-            g.PageUnit = GraphicsUnit.Pixel
+            g.PageUnit = unit
             g.SmoothingMode = SmoothingMode.AntiAlias
             g.TextRenderingHint = Text.TextRenderingHint.AntiAlias
             Dim k = pxPerInch / 72.0F   ' pixels per point
