@@ -10,6 +10,7 @@ Public Module TestHome
         Directory.CreateDirectory(home)
         ' Mono answers SpecialFolder.ApplicationData from XDG_CONFIG_HOME.
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", home)
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Directory.Delete(home, True)
         Return home
     End Function
 End Module
