@@ -394,4 +394,16 @@ Public Module CommonTools
 
 
     End Function
+
+    ''' <summary>
+    ''' ファイルやURLを既定のアプリケーションで開く
+    ''' </summary>
+    ''' <remarks>Mono's shell execute hands a document to no viewer, so under Unix the target goes
+    ''' to xdg-open; where there is none, Start throws as Process.Start(target) does.</remarks>
+    Public Function StartProcess(ByVal target As String) As Process
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Return Process.Start("xdg-open", """" & target & """")
+        End If
+        Return Process.Start(target)
+    End Function
 End Module

@@ -332,6 +332,9 @@ Public Class CustomMasterDataGridView
             ' The whole DataSet is bound and DataMember selects the named table.
             Me.DataSource = getXmlTbl.DataSet
             Me.DataMember = _XmlTableName
+            ' Mono keeps a row of the DataSet-only binding above beside the table's rows; binding
+            ' afresh leaves only the table's rows and the new row.
+            Me.BindingContext = New BindingContext()
         End If
         getXmlds = Nothing
     End Sub

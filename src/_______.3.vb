@@ -124,7 +124,7 @@ Public Class メインメニュー
             ' The inner Try turns a failed launch, such as a missing PDF or no viewer, into a
             ' warning rather than the general error handler.
             Try
-                System.Diagnostics.Process.Start(pdfPath)
+                CommonTools.StartProcess(pdfPath)
             Catch ex As Exception
                 MessageBox.Show("PDFファイルを開くことができません。", "ヘルプ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
@@ -144,7 +144,7 @@ Public Class メインメニュー
             Else
                 ' The address comes from the ReleaseNoteDownloadUrl app setting and opens in the
                 ' default handler.
-                System.Diagnostics.Process.Start(ConfigurationManager.AppSettings("ReleaseNoteDownloadUrl"))
+                CommonTools.StartProcess(ConfigurationManager.AppSettings("ReleaseNoteDownloadUrl"))
             End If
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)

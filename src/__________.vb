@@ -254,7 +254,7 @@ Public Class オプションダイアログ
             Dim filePath As String = Path.Combine(AppSettings.GetAttachmentPath, "物件データ移行手順.pdf")
 
             Try
-                Diagnostics.Process.Start(filePath)
+                CommonTools.StartProcess(filePath)
             Catch ex As Exception
                 MessageBox.Show("PDFファイルを開くことができません。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Try
@@ -639,7 +639,7 @@ Public Class オプションダイアログ
     ''' </summary>
     Private Sub 郵便番号CSVダウンロードリンク_Click(sender As System.Object, e As System.EventArgs) Handles LinkLabe_郵便番号CSVダウンロードリンク.Click
         Try
-            Process.Start(LinkLabe_郵便番号CSVダウンロードリンク.Text)
+            CommonTools.StartProcess(LinkLabe_郵便番号CSVダウンロードリンク.Text)
         Catch ex As Exception
             ErrorCatch.OnError(ex, False)
         End Try

@@ -108,7 +108,7 @@ Public Class 申請書作成画面_計画書
                     ' own notes file in the attachment folder.
                     Dim path As String = System.IO.Path.Combine(AppSettings.GetAttachmentPath(), _申請書_計画書.基本情報.申請書種別名 & "_注意事項.pdf")
                     Try
-                        Process.Start(path)
+                        CommonTools.StartProcess(path)
                     Catch ex As Exception
                         ' A file that fails to open only shows a warning. It does not go to the
                         ' general error handler.

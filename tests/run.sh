@@ -7,7 +7,7 @@ dotnet build tests/JALMETRO.Tests/JALMETRO.Tests.vbproj -nologo -v q || exit 1
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 export MONO_IOMAP=all
 log=$(mktemp)
-timeout 1800 xvfb-run -a mono "$runner" tests/JALMETRO.Tests/bin/Debug/net48/JALMETRO.Tests.dll -parallel none "$@" 2>&1 | tee "$log"
+timeout 900 xvfb-run -a mono "$runner" tests/JALMETRO.Tests/bin/Debug/net48/JALMETRO.Tests.dll -parallel none "$@" 2>&1 | tee "$log"
 rc=$?
 line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$log" | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<< "$line")

@@ -10,6 +10,8 @@ Public Module TestHome
         Directory.CreateDirectory(home)
         ' Mono answers SpecialFolder.ApplicationData from XDG_CONFIG_HOME.
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", home)
+        ' Mono's file dialogs open on the desktop folder and stop on a message when it is missing.
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", home)
         AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Directory.Delete(home, True)
         Return home
     End Function
