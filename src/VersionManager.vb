@@ -12,10 +12,11 @@ Public Class VersionManager
 
     ''' <summary>
     ''' 読み込んだエンティティを、指定バージョンの構成から現在の構成へ変換する.
-    ''' The only layout differences the code shows are the items renamed up to version 1.0.0.7, and
-    ''' those are already taken over while loading by the entities' Obsolete write-only properties.
-    ''' The current layout (第四面 集約版, 第五面 住戸) holds no such members, so nothing is left to
-    ''' convert here.
+    ''' The code shows two differences between versions. Items renamed up to version 1.0.0.7 are
+    ''' taken over while loading by the Obsolete write-only properties of the older page classes.
+    ''' The older seven-page layout (第四面 見取図・配置図, 第五面 非住宅, 第六面 住宅, 第七面 住戸) is not
+    ''' held by the current 計画書 at all, and the code names neither the version at which the layout
+    ''' changed nor how the older pages map onto 第四面 集約版. So nothing is converted here.
     ''' </summary>
     Public Shared Sub ConvertEntity(ByVal entity As Entity.申請書, ByVal バージョン As String)
     End Sub
