@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 
 ''' <summary>
@@ -67,16 +66,6 @@ Public Class ApplicationTests
         Return control
     End Function
 
-    Private Shared Function Member(target As Object, name As String) As Object
-        Const flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-        Dim p = target.GetType().GetProperty(name, flags)
-        Return If(p IsNot Nothing, p.GetValue(target), target.GetType().GetField(name, flags).GetValue(target))
-    End Function
-
-    Private Shared Sub Run(target As Object, name As String, ParamArray args() As Object)
-        target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, args)
-    End Sub
-
     ''' <summary>Gives every writable value of the tree a value, and every list two filled rows.</summary>
     Private Shared Sub Fill(target As Object, ByRef n As Integer)
         For Each p In target.GetType().GetProperties().Where(Function(x) x.CanRead AndAlso x.GetIndexParameters().Length = 0)
@@ -113,9 +102,9 @@ Public Class ApplicationTests
         Dim dialog As New 申請書新規作成ダイアログ("")
         _forms.Add(dialog)
         dialog.Show()
-        Member(dialog, "TextBox_物件名").Text = name
-        Member(dialog, "ComboBox_判定区分").SelectedValue = "1"
-        Member(dialog, "ComboBox_申請書種別").SelectedValue = "1"
+        Part(Of Object)(dialog, "TextBox_物件名").Text = name
+        Part(Of Object)(dialog, "ComboBox_判定区分").SelectedValue = "1"
+        Part(Of Object)(dialog, "ComboBox_申請書種別").SelectedValue = "1"
         Run(dialog, "NewButton_Click", Nothing, EventArgs.Empty)
         Dim made = dialog.物件申請書作成
         Assert.Equal(name, made.物件名)
@@ -262,22 +251,22 @@ Public Class ApplicationTests
             app.計画書.第五面.Add(New Entity.計画書_住戸に関する事項 With {.番号 = n, .住戸の番号 = "ABC"(n - 1)})
         Next
         Dim screen = Show(New 申請書作成画面_計画書_第五面_集約版(app))
-        Dim grid = CType(Member(screen, "DataGridView_住戸選択"), DataGridView)
+        Dim grid = Part(Of DataGridView)(screen, "DataGridView_住戸選択")
 
         ' ▲ on the third row, as Button_上移動 does.
-        grid.CurrentCell = grid.Rows(2).Cells(CType(Member(screen, "Column_住戸選択_住戸の番号"), DataGridViewColumn).Name)
+        grid.CurrentCell = grid.Rows(2).Cells(Part(Of DataGridViewColumn)(screen, "Column_住戸選択_住戸の番号").Name)
         Run(screen, "移動", -1)
         Assert.Equal({"A", "C", "B"}, app.計画書.第五面.Select(Function(x) x.住戸の番号))
         ' コピー of unit 1 onto unit 3, as Button_コピー hands the list to the dialog.
         Dim dialog As New コピーダイアログ(Of Entity.計画書_住戸に関する事項)(app.計画書.第五面, "住戸に関する事項", True)
         _forms.Add(dialog)
-        Member(dialog, "TextBox_コピー元").Text = "1"
-        Member(dialog, "TextBox_コピー先_From").Text = "3"
+        Part(Of Object)(dialog, "TextBox_コピー元").Text = "1"
+        Part(Of Object)(dialog, "TextBox_コピー先_From").Text = "3"
         Run(dialog, "CopyButton_Click", Nothing, EventArgs.Empty)
         Run(screen, "EntityToDataGridView") ' as Button_コピー does after OK
 
-        CType(Member(screen, "TabControl"), TabControl).SelectedTab = CType(Member(screen, "TabPage_住戸入力"), TabPage)
-        Dim shown As List(Of Entity.計画書_住戸に関する事項) = Member(screen, "入力フォーム_他の住戸に関する事項").GetValues()
+        Part(Of TabControl)(screen, "TabControl").SelectedTab = Part(Of TabPage)(screen, "TabPage_住戸入力")
+        Dim shown As List(Of Entity.計画書_住戸に関する事項) = Part(Of Object)(screen, "入力フォーム_他の住戸に関する事項").GetValues()
         Assert.Equal({"A", "C", "A"}, shown.Select(Function(x) x.住戸の番号))
     End Sub
 

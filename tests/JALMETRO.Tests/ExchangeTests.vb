@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports System.Xml.XPath
 Imports Ionic.Zip
@@ -68,14 +67,6 @@ Public Class ExchangeTests
         Return path
     End Function
 
-    Private Shared Function Find(Of T As Control)(container As Control, name As String) As T
-        Return CType(container.Controls.Find(name, True).Single(), T)
-    End Function
-
-    Private Shared Sub Handler(form As Form, name As String, Optional e As EventArgs = Nothing)
-        form.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {Nothing, If(e, EventArgs.Empty)})
-    End Sub
-
     ' 選択 on row 0 of a grid, as a click on its 選択 button cell.
     Private Shared Function SelectCell(grid As DataGridView, column As String) As DataGridViewCellEventArgs
         Return New DataGridViewCellEventArgs(grid.Columns(column).Index, 0)
@@ -98,7 +89,7 @@ Public Class ExchangeTests
         target.計画書.第二面.建築主.氏名 = ""
         Using dialog As New 申請書データ読込ダイアログ(target)
             Find(Of TextBox)(dialog, "TextBox_申請ファイル読込").Text = file
-            Handler(dialog, "TakingButton_申請ファイル読込_Click")
+            Run(dialog, "TakingButton_申請ファイル読込_Click")
             Assert.True(dialog.ChangeInfo)
         End Using
         Assert.Equal("山田太郎", target.計画書.第二面.建築主.氏名)
@@ -120,7 +111,7 @@ Public Class ExchangeTests
         Dim target = NewPlan("読込先", 1, 1)
         Using dialog As New 申請書データ読込ダイアログ(target)
             Find(Of TextBox)(dialog, "TextBox_エクスポートファイル読込").Text = file
-            Handler(dialog, "TakingButton_エクスポートファイル読込_Click")
+            Run(dialog, "TakingButton_エクスポートファイル読込_Click")
             Assert.True(dialog.ChangeInfo)
         End Using
         Assert.Equal("輸出主", target.計画書.第二面.建築主.氏名)
@@ -143,10 +134,10 @@ Public Class ExchangeTests
         Dim target = NewPlan("読込先", 1, 1)
         Using dialog As New 申請書データ読込ダイアログ(target)
             Find(Of TextBox)(dialog, "TextBox_物件名").Text = name
-            Handler(dialog, "SerchButton_Click")
+            Run(dialog, "SerchButton_Click")
             Dim grid = Find(Of DataGridView)(dialog, "SearchDataGridView")
             Assert.Equal(1, grid.Rows.Count)
-            Handler(dialog, "SearchDataGridView_CellContentClick", SelectCell(grid, "Column_選択"))
+            Run(dialog, "SearchDataGridView_CellContentClick", Nothing, SelectCell(grid, "Column_選択"))
             Assert.True(dialog.ChangeInfo)
         End Using
         Assert.Equal("新しい建築主", target.計画書.第二面.建築主.氏名)
@@ -180,10 +171,10 @@ Public Class ExchangeTests
         Dim target = NewPlan("読込先", 1, 1)
         Try
             Using dialog As New 申請書データ読込ダイアログ(target)
-                Handler(dialog, "Button_建築確認申請書物件選択_検索_Click")
+                Run(dialog, "Button_建築確認申請書物件選択_検索_Click")
                 Dim grid = Find(Of DataGridView)(dialog, "DataGridView_建築確認申請書物件選択_物件選択")
                 Assert.Equal({"R1/A2", "R4/D1"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Column_建築確認申請書物件選択_物件ID").Value & "/" & r.Cells("Column_建築確認申請書物件選択_申請書ID").Value))
-                Handler(dialog, "DataGridView_建築確認申請書物件選択_物件選択_CellContentClick", SelectCell(grid, "Column_建築確認申請書物件選択_選択"))
+                Run(dialog, "DataGridView_建築確認申請書物件選択_物件選択_CellContentClick", Nothing, SelectCell(grid, "Column_建築確認申請書物件選択_選択"))
                 Assert.True(dialog.ChangeInfo)
             End Using
         Finally
@@ -318,7 +309,7 @@ Public Class ExchangeTests
         Dim target As New Entity.申請書_計画書
         target.計画書.第二面.建築主.住所_番地 = "元の番地"
         target.計画書.第二面.その他の建築主.Add(New Entity.建築主 With {.氏名 = "消える"})
-        GetType(EntityController).GetMethod("ReadXmlWithDefine", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(New EntityController(), {target, source, define})
+        Run(New EntityController(), "ReadXmlWithDefine", target, source, define)
 
         With target.計画書.第二面.建築主
             Assert.Equal({"佐藤", "佐藤建設　東京支店", "元の番地", "", "100-0001"}, {.氏名, .会社名, .住所_番地, .電話番号, .郵便番号})

@@ -3,37 +3,9 @@ Imports System.Text
 Imports System.Windows.Forms
 
 ''' <summary>
-''' Reaches the program's private handlers and answers the modal dialogs they open, so a job runs
-''' through its own code as a click would run it.
+''' Data folders, zips and index entries that the option and master tests make.
 ''' </summary>
 Friend Module OptTestKit
-
-    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-
-    ''' <summary>A control or field of the object (designer controls are Friend).</summary>
-    Public Function Part(Of T)(owner As Object, name As String) As T
-        Dim type = owner.GetType()
-        While type IsNot Nothing
-            Dim p = type.GetProperty(name, Flags Or BindingFlags.DeclaredOnly)
-            If p IsNot Nothing Then Return CType(p.GetValue(owner), T)
-            Dim f = type.GetField(name, Flags Or BindingFlags.DeclaredOnly)
-            If f IsNot Nothing Then Return CType(f.GetValue(owner), T)
-            type = type.BaseType
-        End While
-        Throw New MissingMemberException(owner.GetType().Name, name)
-    End Function
-
-    ''' <summary>Calls a private member, e.g. a click handler with (Nothing, EventArgs.Empty).</summary>
-    Public Function Run(owner As Object, name As String, ParamArray args As Object()) As Object
-        If args.Length = 0 Then args = {Nothing, EventArgs.Empty}
-        Dim type = owner.GetType()
-        While type IsNot Nothing
-            Dim m = type.GetMethods(Flags Or BindingFlags.DeclaredOnly).FirstOrDefault(Function(x) x.Name = name AndAlso x.GetParameters().Length = args.Length)
-            If m IsNot Nothing Then Return m.Invoke(owner, args)
-            type = type.BaseType
-        End While
-        Throw New MissingMethodException(owner.GetType().Name, name)
-    End Function
 
     ''' <summary>A data folder of the test's own with the initial files; the old one comes back on Dispose.</summary>
     Public Function OwnDataPath() As IDisposable

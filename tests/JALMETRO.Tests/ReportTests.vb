@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 Imports GrapeCity.ActiveReports.Document
@@ -76,13 +75,9 @@ Public Class ReportTests
         Return path
     End Function
 
-    Private Shared Function Invoke(target As Object, name As String, ParamArray args() As Object) As Object
-        Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
-    End Function
-
     ' What a page recorded: each control's text and place (inches from the paper's corner).
     Private Shared Function Items(page As Page) As List(Of (Text As String, X As Single, Y As Single))
-        Dim recorded As IEnumerable = GetType(Page).GetField("Items", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(page)
+        Dim recorded = Part(Of IEnumerable)(page, "Items")
         Dim result As New List(Of (Text As String, X As Single, Y As Single))
         For Each it In recorded
             Dim t = it.GetType()
@@ -105,28 +100,24 @@ Public Class ReportTests
     ' A page screen's プレビュー: its GetReport on the saved file.
     Private Shared Function Preview(screen As Control, path As String) As List(Of String)
         Using screen
-            Return Texts(CType(Invoke(screen, "GetReport", path), SectionDocument).Pages)
+            Return Texts(CType(Run(screen, "GetReport", path), SectionDocument).Pages)
         End Using
     End Function
 
     ' 印刷ダイアログ_計画書 as Button_印刷_Click opens it on the saved file, after its Load.
     Private Shared Function OpenPrintDialog(path As String, ParamArray checks() As String) As 印刷ダイアログ_計画書
         Dim dialog As New 印刷ダイアログ_計画書(path)
-        Invoke(dialog, "印刷ダイアログ_計画書_Load", Nothing, EventArgs.Empty)
+        Run(dialog, "印刷ダイアログ_計画書_Load", Nothing, EventArgs.Empty)
         For Each name In checks
             Find(Of CheckBox)(dialog, name).Checked = True
         Next
         Return dialog
     End Function
 
-    Private Shared Function Find(Of T As Control)(container As Control, name As String) As T
-        Return CType(container.Controls.Find(name, True).Single(), T)
-    End Function
-
     ' The pages プレビュー, 印刷 and PDF出力 hand on: CreatePages' document.
     Private Shared Function CreatePages(dialog As 印刷ダイアログ_計画書) As SectionDocument
-        Invoke(dialog, "CreatePages")
-        Return CType(GetType(印刷ダイアログ_計画書).GetField("_reportDoc", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), SectionDocument)
+        Run(dialog, "CreatePages")
+        Return Part(Of SectionDocument)(dialog, "_reportDoc")
     End Function
 
     Private Shared Function PdfPageCount(path As String) As Integer
@@ -165,7 +156,7 @@ Public Class ReportTests
     <Fact>
     Public Sub PrintDialogMakesTheChosenPagesInOrder()
         Dim dialog = OpenPrintDialog(Save(NewPlan(1, 1, 建築主:=1, 設計者:=4, 委任者:=3)))
-        Invoke(dialog, "AllSelectButton_Click", Nothing, EventArgs.Empty)
+        Run(dialog, "AllSelectButton_Click", Nothing, EventArgs.Empty)
         Dim document = CreatePages(dialog)
 
         Dim pages = Texts(document.Pages)
@@ -196,7 +187,7 @@ Public Class ReportTests
     <Fact>
     Public Sub PreviewDialogShowsTheReportAndExportsIt()
         Dim plan = NewPlan(1, 1, 0, 0, 0)
-        Dim document = CType(Invoke(New 申請書作成画面_計画書_第三面(plan), "GetReport", Save(plan)), SectionDocument)
+        Dim document = CType(Run(New 申請書作成画面_計画書_第三面(plan), "GetReport", Save(plan)), SectionDocument)
         Dim pdfPath = IO.Path.Combine(_dir, "プレビュー.pdf")
 
         Using dialog As New プレビューダイアログ(document)
