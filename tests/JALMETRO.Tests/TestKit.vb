@@ -44,3 +44,45 @@ Friend Module TestKit
         Return CType(container.Controls.Find(name, True).Single(), T)
     End Function
 End Module
+
+''' <summary>
+''' Answers the modal dialogs opened while it lives: message boxes get Yes (their texts are kept),
+''' file dialogs get the next path, other dialogs go to OnDialog.
+''' </summary>
+Friend Class OptModalDriver
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Public OnDialog As Action(Of Form)
+    Private ReadOnly _files As New Queue(Of String)
+    Private ReadOnly _timer As New Timer With {.Interval = 50}
+    Private ReadOnly _seen As New HashSet(Of Form)
+
+    Public Sub New(ParamArray files As String())
+        For Each f In files
+            _files.Enqueue(f)
+        Next
+        AddHandler _timer.Tick, AddressOf Answer
+        _timer.Start()
+    End Sub
+
+    Private Sub Answer(sender As Object, e As EventArgs)
+        For Each form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible AndAlso Not _seen.Contains(f)).ToList()
+            ' The file dialog's form is reused from one dialog to the next.
+            If form.GetType().Name <> "DialogForm" Then _seen.Add(form)
+            If form.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(form.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form)))
+                form.DialogResult = DialogResult.Yes
+            ElseIf form.GetType().Name = "DialogForm" Then
+                form.Controls.OfType(Of ComboBox)().ElementAt(1).Text = _files.Dequeue()
+                form.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+            ElseIf OnDialog IsNot Nothing Then
+                OnDialog(form)
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Dispose()
+    End Sub
+End Class
