@@ -189,34 +189,30 @@ Public Class ExchangeTests
     <Fact>
     Public Sub 申請書インポート_SavesTheFileAsANewPropertyInTheIndex()
         Dim file = Export(NewPlan("取込元", 1, 1))
-        Dim elem As XElement
-        Using zip = ZipFile.Read(file, New ReadOptions With {.Encoding = GlobalConst.ApplicationZipEncoding})
-            Dim entry = zip.SelectEntries("*.xml").Single()
-            Using reader As New StreamReader(entry.OpenReader())
-                elem = XElement.Load(reader)
+        ' 新規物件 and 申請書種別 2 chosen in the dialog; the confirmation is answered Yes.
+        Using search As New 物件検索画面(), dialog As New 申請書インポートダイアログ(search)
+            dialog.Show()
+            Find(Of TextBox)(dialog, "TextBox_インポートファイル").Text = file
+            Find(Of RadioButton)(dialog, "RadioButton_新規物件").Checked = True
+            Find(Of TextBox)(dialog, "TextBox_物件名").Text = "取込物件"
+            Find(Of ComboBox)(dialog, "ComboBox_申請書").SelectedValue = "2"
+            Using driver As New OptModalDriver()
+                Run(dialog, "ImportButton_Click")
+                Assert.Equal("インポートが完了しました。", driver.Messages.Last())
             End Using
         End Using
-
-        ' ImportButton_Click after its questions, for 新規物件 and 申請書種別 2 chosen in the dialog.
-        Dim imported As New Entity.申請書_計画書
-        imported.基本情報 = New Entity.申請書_基本情報 With {.新規フラグ = True, .物件ID = Guid.NewGuid().ToString("N"), .物件名 = "取込物件",
-            .申請書ID = Guid.NewGuid().ToString("N"), .判定区分 = GlobalConst.Get判定区分(elem.<基本情報>.<判定区分>.Value), .申請書種別 = 2,
-            .バージョン = GlobalConst.ApplicationVersion, .作成日 = Date.Now, .更新日 = Date.Now}
-        Dim controller As New EntityController
-        controller.ReadOtherXmlToEntity(elem, imported, True, True, True)
-        Dim path = AppSettings.GetDataFilePath(imported.物件ID, imported.申請書ID)
-        Directory.CreateDirectory(IO.Path.GetDirectoryName(path))
-        controller.SaveEntityToXml(imported, path, "申請書インポート", True, imported)
-        Call New IndexFileController().Add申請書(imported)
-        _saved.Add(imported.申請書ID)
+        Dim imported = XDocument.Load(AppSettings.GetIndexFilePath()).Descendants("物件").Last(Function(p) p.<物件名>.Value = "取込物件")
+        Dim importedID = imported.<申請書>.<申請書ID>.Value
+        _saved.Add(importedID)
+        Dim path = AppSettings.GetDataFilePath(imported.<物件ID>.Value, importedID)
 
         Dim saved = XElement.Load(path)
-        Assert.Equal({imported.物件ID, "取込物件", "2", "山田太郎", "取込元の建物"},
+        Assert.Equal({imported.<物件ID>.Value, "取込物件", "2", "山田太郎", "取込元の建物"},
                      {saved.<基本情報>.<物件ID>.Value, saved.<基本情報>.<物件名>.Value, saved.<基本情報>.<申請書種別>.Value,
                       saved.<計画書>.<第二面>.<建築主>.<氏名>.Value, saved.<計画書>.<第二面>.<備考>.<建築物の名称>.Value})
-        Dim 物件 = New IndexFileController().Get物件(imported.物件ID)
+        Dim 物件 = New IndexFileController().Get物件(imported.<物件ID>.Value)
         Assert.Equal("取込物件", 物件.<物件名>.Value)
-        Assert.Equal(imported.申請書ID, 物件.<申請書>.<申請書ID>.Value)
+        Assert.Equal(importedID, 物件.<申請書>.<申請書ID>.Value)
     End Sub
 
     ' Button_申請書データ読込_Click shows the loaded data again with MenuButtonClick(12) for 種別 1 and (11)
