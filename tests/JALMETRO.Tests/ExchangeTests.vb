@@ -4,9 +4,9 @@ Imports Ionic.Zip
 
 ''' <summary>
 ''' The exchange jobs: 申請ファイル作成 (.jalmetro), 申請書エクスポート (.eneexp), the four sources of
-''' 申請書データ読込 and 申請書インポート. 申請書データ読込ダイアログ's handlers are called as the dialog calls
-''' them; the jobs whose handlers ask first (Yes/No, SaveFileDialog) are run with the calls the handler
-''' makes after asking. The other tool's files (建築確認申請書作成ツール) are written here by hand.
+''' 申請書データ読込 and 申請書インポート. 申請書データ読込ダイアログ's and 申請書インポートダイアログ's handlers are
+''' called as the dialogs call them; 申請ファイル作成 and 申請書エクスポート, whose handlers ask first
+''' (Yes/No, SaveFileDialog), are run with the calls the handler makes after asking. The other tool's files (建築確認申請書作成ツール) are written here by hand.
 ''' </summary>
 Public Class ExchangeTests
     Implements IDisposable
