@@ -393,14 +393,14 @@ Public Class オプションダイアログ
             Dim maxShinseishoId As String = indexXDoc.XPathSelectElements("//申請書ID").Max(Function(x) x.Value)
 
             ' 新IDが現在の最大ID以下にならないようにする
-            ' 新IDの方が小さい場合は最大ID+1から採番する
-            If newBukkenId < maxBukkenId Then
+            ' 新IDが最大ID以下の場合は最大ID+1から採番する
+            If newBukkenId <= maxBukkenId Then
                 ' For example, if the index already holds …900007 and the start ID is …900001,
                 ' numbering continues from …900008, so imported IDs never collide with existing
                 ' ones.
                 newBukkenId = String.Concat(Convert.ToInt64(maxBukkenId) + 1)
             End If
-            If newShinseishoId < maxShinseishoId Then
+            If newShinseishoId <= maxShinseishoId Then
                 newShinseishoId = String.Concat(Convert.ToInt64(maxShinseishoId) + 1)
             End If
 

@@ -151,25 +151,32 @@ Public Class OptionTests
     End Sub
 
     <Fact>
-    Public Sub ImportContinuesAfterTheHighestIdAndRefusesLocksAndNonZips()
+    Public Sub SecondImportOfTheDayContinuesAfterTheFirstAndRefusesLocksAndNonZips()
         Dim work = TempDir()
         Using OwnDataPath()
             Dim today = Date.Now.ToString("yyyyMMdd")
-            WriteIndex(物件(today & "900007", "既存邸"))
-            Dim zip = IO.Path.Combine(work, "in.eneexp")
-            WriteZip(zip, "申請書インデックス.xml", New XElement("申請書インデックス", 物件("20230101000000", "別邸")).ToString(),
-                     "20230101000000/20230101000000.xml", "<申請書><基本情報><物件ID>20230101000000</物件ID></基本情報></申請書>")
+            Dim zips = {"別邸", "離れ"}.Select(Function(name)
+                                                  Dim zip = IO.Path.Combine(work, name & ".eneexp")
+                                                  WriteZip(zip, "申請書インデックス.xml", New XElement("申請書インデックス", 物件("20230101000000", name)).ToString(),
+                                                           "20230101000000/20230101000000.xml", "<申請書><基本情報><物件ID>20230101000000</物件ID><物件名>" & name & "</物件名></基本情報></申請書>")
+                                                  Return zip
+                                              End Function).ToArray()
             Dim notZip = IO.Path.Combine(work, "text.eneexp")
             File.WriteAllText(notZip, "not a zip")
             Dim dialog As New オプションダイアログ(オプションダイアログ.CallType.Normal)
 
-            Using driver As New OptModalDriver(notZip, zip)
-                Run(dialog, "Button_物件データ保存先_物件データインポート_Click")
-                Run(dialog, "Button_物件データ保存先_物件データインポート_Click")
+            Using driver As New OptModalDriver(notZip, zips(0), zips(1))
+                For i = 1 To 3
+                    Run(dialog, "Button_物件データ保存先_物件データインポート_Click")
+                Next
                 Assert.Equal("インポートファイルがZIP形式ではありません。", driver.Messages(1))
             End Using
             Dim ids = XDocument.Load(AppSettings.GetIndexFilePath()).Descendants("物件ID").Select(Function(x) x.Value)
-            Assert.Equal({today & "900007", today & "900008"}, ids)
+            Assert.Equal({today & "900001", today & "900002"}, ids)
+            For Each pair In ids.Zip({"別邸", "離れ"}, Function(id, name) New With {id, name})
+                Dim data = XDocument.Load(IO.Path.Combine(AppSettings.UserConfig.DataPath, pair.id, pair.id & ".xml"))
+                Assert.Equal(pair.name, data.Root.Element("基本情報").Element("物件名").Value)
+            Next
 
             WriteIndex(物件("20240101100000", "編集中邸", "other-process"))
             Using driver As New OptModalDriver()
