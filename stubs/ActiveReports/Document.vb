@@ -128,7 +128,7 @@ Namespace GrapeCity.ActiveReports.Document
         ''' <summary>Text record from a Label or TextBox; css is the "Normal" rule followed by the control's Style.</summary>
         Friend Shared Function ForText(c As SectionReportModel.ARControl, x As Single, y As Single, text As String, css As String,
                                        font As Font, fore As Color, back As Color, padding As PaddingEx,
-                                       border As SectionReportModel.Border) As PageItem
+                                       border As SectionReportModel.Border, multiLine As Boolean) As PageItem
             Dim it As New PageItem With {.Kind = PageItemKind.Text, .X = x + c.Left, .Y = y + c.Top, .W = c.Width, .H = c.Height, .Text = text}
             For Each part In If(css, "").Split(";"c)
                 Dim i = part.IndexOf(":"c)
@@ -158,6 +158,8 @@ Namespace GrapeCity.ActiveReports.Document
                         End Try
                 End Select
             Next
+            ' MultiLine = False keeps the text on one line, which the drawing clips to the box.
+            If Not multiLine Then it.Wrap = False : it.Text = it.Text?.Replace(vbCr, "").Replace(vbLf, "")
             If font IsNot Nothing Then
                 it.FontSize = font.SizeInPoints
                 it.Bold = font.Bold
@@ -178,7 +180,7 @@ Namespace GrapeCity.ActiveReports.Document
 
         ''' <summary>A System.Drawing font (size in points) for a control Style's font-family, font-size and font-weight.</summary>
         Friend Shared Function FontFromCss(css As String) As Font
-            Dim look = ForText(New SectionReportModel.Label(), 0, 0, Nothing, css, Nothing, Color.Empty, Color.Empty, Nothing, Nothing)
+            Dim look = ForText(New SectionReportModel.Label(), 0, 0, Nothing, css, Nothing, Color.Empty, Color.Empty, Nothing, Nothing, True)
             Dim family = FontFamilyName
             For Each part In If(css, "").Split(";"c)
                 Dim i = part.IndexOf(":"c)

@@ -142,7 +142,7 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         End Property
 
         Friend Overrides Sub AddTo(page As ArDoc.Page, x As Single, y As Single, normalCss As String)
-            page.Items.Add(ArDoc.PageItem.ForText(Me, x, y, Text, normalCss & ";" & Style, _font, Color.Empty, Color.Empty, Padding, Border))
+            page.Items.Add(ArDoc.PageItem.ForText(Me, x, y, Text, normalCss & ";" & Style, _font, Color.Empty, Color.Empty, Padding, Border, MultiLine))
         End Sub
     End Class
 
@@ -184,7 +184,7 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         End Property
 
         Friend Overrides Sub AddTo(page As ArDoc.Page, x As Single, y As Single, normalCss As String)
-            page.Items.Add(ArDoc.PageItem.ForText(Me, x, y, Text, normalCss & ";" & Style, Font, ForeColor, BackColor, Nothing, Border))
+            page.Items.Add(ArDoc.PageItem.ForText(Me, x, y, Text, normalCss & ";" & Style, Font, ForeColor, BackColor, Nothing, Border, MultiLine))
         End Sub
     End Class
 
