@@ -323,7 +323,7 @@ Public Class CustomMasterDataGridView
             getXmlTbl = getXmlds.Tables(_XmlTableName)
             'キーの存在しない行をカット
             For lpCount As Integer = 0 To getXmlTbl.Rows.Count - 1
-                If getXmlTbl.Rows.Count >= errLineNo AndAlso keyCheck(getXmlTbl.Rows) = True Then
+                If getXmlTbl.Rows.Count >= errLineNo AndAlso keyCheck(getXmlTbl.Rows(errLineNo)) = True Then
                     getXmlTbl.Rows(errLineNo).Delete()
                 Else
                     errLineNo = errLineNo + 1
@@ -448,20 +448,15 @@ Public Class CustomMasterDataGridView
     '
     ' 備考：
     '***************************************************************
-    Private Function keyCheck(rc As DataRowCollection) As Boolean
-        ' With no keys, returns True only when every field of every row is empty. With keys,
-        ' returns True when any row has an empty value in any key. All rows are checked each time.
+    Private Function keyCheck(row As DataRow) As Boolean
+        ' With no keys, returns True only when every field of the row is empty. With keys,
+        ' returns True when the row has an empty value in any key.
         Dim keydataCheck As Boolean = False
         Dim errFlg As Boolean = False
         If _PrimaryKey.Count = 0 Then
-            For lpRowCount As Integer = 0 To rc.Count - 1
-                For lpCount As Integer = 0 To rc(lpRowCount).ItemArray.Count - 1
-                    If Not rc(lpRowCount)(lpCount) Is Nothing AndAlso rc(lpRowCount)(lpCount).ToString <> String.Empty Then
-                        keydataCheck = True
-                        Exit For
-                    End If
-                Next
-                If keydataCheck = True Then
+            For lpCount As Integer = 0 To row.ItemArray.Count - 1
+                If Not row(lpCount) Is Nothing AndAlso row(lpCount).ToString <> String.Empty Then
+                    keydataCheck = True
                     Exit For
                 End If
             Next
@@ -469,14 +464,9 @@ Public Class CustomMasterDataGridView
                 errFlg = True
             End If
         Else
-            For lpCount As Integer = 0 To rc.Count - 1
-                For Each lpPK As String In _PrimaryKey
-                    If rc(lpCount)(lpPK).ToString = String.Empty Then
-                        errFlg = True
-                        Exit For
-                    End If
-                Next
-                If errFlg = True Then
+            For Each lpPK As String In _PrimaryKey
+                If row(lpPK).ToString = String.Empty Then
+                    errFlg = True
                     Exit For
                 End If
             Next

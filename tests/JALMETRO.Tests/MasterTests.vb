@@ -64,6 +64,18 @@ Public Class MasterTests
     End Sub
 
     <Fact>
+    Public Sub MasterGridDropsOnlyTheRecordWithoutName()
+        Using OwnDataPath()
+            File.WriteAllText(AppSettings.GetFilePath_マスタデータ_建築主(), Owners.Replace("</NewDataSet>", "<建築主><氏名/><会社名>名無し</会社名></建築主></NewDataSet>"))
+            Dim screen = ShowMasterScreen()
+            Dim grid = Part(Of CustomMasterDataGridView)(screen, "BuildingOwnerDataGridView")
+
+            Assert.Equal({"山田太郎", "鈴木一郎", ""}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(If(r.Cells("建築主_氏名").Value, ""))))
+            screen.FindForm().Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MasterExportZipsBothMasterFiles()
         Dim zip = IO.Path.Combine(TempDir(), "master.eneexp")
         Using OwnDataPath()
