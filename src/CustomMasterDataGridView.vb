@@ -45,6 +45,9 @@ Public Class CustomMasterDataGridView
     Protected Overrides Sub OnCellClick(ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         Try
             MyBase.OnCellClick(e)
+            ' Mono's grid takes no focus from a click once focus has left it, so typing would go
+            ' elsewhere.
+            If Not Me.ContainsFocus Then Me.Focus()
             If e.RowIndex = -1 OrElse e.ColumnIndex = -1 Then Exit Sub
             If _ModeColumn IsNot Nothing AndAlso _DeleteColumn IsNot Nothing Then
                 ' The last row is left out because it is the new-row placeholder when the grid
@@ -78,6 +81,17 @@ Public Class CustomMasterDataGridView
     End Sub
 
     '***************************************************************
+    ' 機能：新規行への移動処理
+    '
+    ' 備考：Mono adds a record through the binding whenever the current cell enters the new row,
+    '       and cancels or adds it again as the current cell moves, so under Mono the record is
+    '       added only when typing starts (OnCellBeginEdit).
+    '***************************************************************
+    Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+        If Environment.OSVersion.Platform <> PlatformID.Unix Then MyBase.OnUserAddedRow(e)
+    End Sub
+
+    '***************************************************************
     ' 機能：セルの編集開始処理
     '
     ' 引数：なし
@@ -92,6 +106,15 @@ Public Class CustomMasterDataGridView
             MyBase.OnCellBeginEdit(e)
 
             If e.RowIndex = -1 OrElse e.ColumnIndex = -1 Then Exit Sub
+            ' Under Mono the new row is left unbound (see OnUserAddedRow): typing there adds a
+            ' record, shown above the new row, and the edit moves to it.
+            If Environment.OSVersion.Platform = PlatformID.Unix AndAlso e.RowIndex = Me.NewRowIndex AndAlso Me.DataSource IsNot Nothing Then
+                e.Cancel = True
+                CType(Me.DataSource, DataSet).Tables(_XmlTableName).Rows.Add()
+                Me.CurrentCell = Me.Item(e.ColumnIndex, e.RowIndex)
+                Me.BeginEdit(True)
+                Exit Sub
+            End If
 
             ' Keeps the text from before editing so OnCellEndEdit can tell whether it changed.
             ' Nothing is kept as an empty string.

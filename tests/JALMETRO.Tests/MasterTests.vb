@@ -23,6 +23,12 @@ Public Class MasterTests
         Return screen
     End Function
 
+    ''' <summary>A mouse click on a cell of the grid.</summary>
+    Private Shared Sub ClickCell(grid As DataGridView, column As String, row As Integer)
+        Dim cell = grid.GetCellDisplayRectangle(grid.Columns(column).Index, row, False)
+        Run(grid, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0))
+    End Sub
+
     <Fact>
     Public Sub MasterGridEditsAddsDeletesAndSavesOwnerRows()
         Using OwnDataPath()
@@ -33,9 +39,17 @@ Public Class MasterTests
             Assert.Equal(3, grid.Rows.Count)
 
             grid.Rows(0).Cells("建築主_会社名").Value = "山田建設株式会社"
-            CType(grid.DataSource, Data.DataSet).Tables("建築主").Rows.Add("佐藤花子")
-            Run(grid, "OnCellClick", New DataGridViewCellEventArgs(grid.Columns("建築主_削除").Index, 1))
+            ' Typed into the new row once focus has left the grid: the click focuses it, and the
+            ' key begins the edit.
+            Dim save = Part(Of Button)(screen, "BuildingOwnerSaveButton")
             Using driver As New OptModalDriver()
+                save.Focus()
+                ClickCell(grid, "建築主_氏名", 2)
+                Assert.True(grid.ContainsFocus)
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = "佐藤花子"
+                Run(grid, "OnCellClick", New DataGridViewCellEventArgs(grid.Columns("建築主_削除").Index, 1))
+                save.Focus()
                 Run(screen, "BuildingOwnerSaveButton_Click")
                 Assert.Equal("データを保存しました。", driver.Messages.Single())
             End Using
@@ -43,6 +57,21 @@ Public Class MasterTests
             Dim masterFile = AppSettings.GetFilePath_マスタデータ_建築主()
             Assert.Equal({"山田太郎", "佐藤花子"}, Names(masterFile, "建築主"))
             Assert.Equal("山田建設株式会社", XElement.Load(masterFile).Element("建築主").Element("会社名").Value)
+            screen.FindForm().Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MasterGridDeletesTheRowOfTheCurrentCellAndWritesNoBlankRecord()
+        Using OwnDataPath()
+            File.WriteAllText(AppSettings.GetFilePath_マスタデータ_建築主(), Owners)
+            Dim screen = ShowMasterScreen()
+            ClickCell(Part(Of CustomMasterDataGridView)(screen, "BuildingOwnerDataGridView"), "建築主_削除", 1)
+            Using driver As New OptModalDriver()
+                Run(screen, "BuildingOwnerSaveButton_Click")
+            End Using
+
+            Assert.Equal({"山田太郎"}, Names(AppSettings.GetFilePath_マスタデータ_建築主(), "建築主"))
             screen.FindForm().Close()
         End Using
     End Sub
