@@ -56,12 +56,12 @@ Public Class AddressSearchButton
             Else
                 ' With several matches the user picks one. Closing the dialog without a choice
                 ' leaves the linked controls unchanged.
-                Dim dialog As New 住所一覧ダイアログ(addressList)
-                dialog.ShowDialog()
-                If dialog.SelectedAddress IsNot Nothing Then
-                    SetAddressControls(dialog.SelectedAddress)
-                End If
-                dialog = Nothing
+                Using dialog As New 住所一覧ダイアログ(addressList)
+                    dialog.ShowDialog()
+                    If dialog.SelectedAddress IsNot Nothing Then
+                        SetAddressControls(dialog.SelectedAddress)
+                    End If
+                End Using
             End If
 
         Catch ex As Exception
