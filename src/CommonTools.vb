@@ -383,6 +383,7 @@ Public Module CommonTools
             Dim image As Drawing.Image = Drawing.Image.FromStream(stream)
             Dim width As Integer = image.Size.Width
             Dim height As Integer = image.Size.Height
+            image.Dispose()
 
             ' The limit is in pixels, whatever the image resolution is.
             If width > 675 OrElse height > 495 Then
