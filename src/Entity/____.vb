@@ -26,7 +26,8 @@ Public Class 検査機関
 
     Public ReadOnly Property 発行者名 As String
         Get
-            Return Get発行者リスト.FirstOrDefault(Function(p) p.IsDefault).発行者名
+            Dim def = Get発行者リスト.FirstOrDefault(Function(p) p.IsDefault)
+            Return If(def Is Nothing, String.Empty, def.発行者名)
         End Get
     End Property
 
@@ -50,6 +51,7 @@ Public Class 検査機関
 
     Private Function Get発行者リスト() As List(Of 検査機関_発行者)
         Dim ret As New List(Of 検査機関_発行者)
+        If _doc Is Nothing Then Return ret
 
         For Each item In _doc.XPathSelectElements("検査機関/発行者")
             ' Default matches "true" in any letter case. A missing attribute means not default.
