@@ -637,7 +637,7 @@ Public Class EntityController
                             Case "Merge"
                                 ' Joins the XPath value and the XPath1 value with a full-width
                                 ' space.
-                                sValue = sourceElement.Value & "　" & CStr(rootElement.XPathSelectElement(GetAttributeValue(element, "XPath1")).Value)
+                                sValue = sourceElement.Value & "　" & CStr(rootElement.XPathSelectElement(GetAttributeValue(element, "XPath1"))?.Value)
                             Case Else
                                 sValue = sourceElement.Value
                         End Select
