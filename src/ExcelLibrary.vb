@@ -22,8 +22,19 @@ Public Class ExcelLibrary
     ''' </summary>
     Public Sub ExcelOpen(ByVal FilePath As String)
 
+        If xlApp IsNot Nothing Then
+            ExcelClose()
+        End If
+
         xlApp = New Application()
-        xlBook = xlApp.Workbooks.Open(FilePath)
+        Try
+            xlBook = xlApp.Workbooks.Open(FilePath)
+        Catch
+            xlApp.Quit()
+            NAR(xlApp)
+            xlApp = Nothing
+            Throw
+        End Try
         xlApp.Visible = False
 
     End Sub
@@ -100,8 +111,11 @@ Public Class ExcelLibrary
             xlBook.SaveAs(fileName)
         End If
 
+        xlBook.Close()
+        NAR(xlBook)
         xlBook = Nothing
         xlApp.Quit()
+        NAR(xlApp)
         xlApp = Nothing
 
     End Sub
@@ -142,10 +156,10 @@ Public Class ExcelLibrary
 
     ''' <summary>
     ''' Clearing the parameter affects only this local copy, so callers set their own variables to
-    ''' Nothing.
+    ''' Nothing. An object that is not a COM object has nothing to release.
     ''' </summary>
     Private Sub NAR(ByVal ReleaseObject As Object)
-        If (ReleaseObject IsNot Nothing) Then
+        If (ReleaseObject IsNot Nothing) AndAlso System.Runtime.InteropServices.Marshal.IsComObject(ReleaseObject) Then
             System.Runtime.InteropServices.Marshal.ReleaseComObject(ReleaseObject)
             ReleaseObject = Nothing
         Else
