@@ -114,7 +114,7 @@ Public Class GlobalConst
     ''' <summary>変更のあったセルの背景色</summary>
     Public Shared ReadOnly UpdateCellBackColor As Color = Color.LightPink
     ''' <summary>変更のあったセルのテキスト色</summary>
-    Public Shared ReadOnly UpdateCellForeColor As Color = Color.LightPink
+    Public Shared ReadOnly UpdateCellForeColor As Color = System.Drawing.SystemColors.ControlText
     ''' <summary>削除対象のセルの背景色</summary>
     Public Shared ReadOnly DeleteCellBackColor As Color = Color.DarkGray
     ''' <summary>警告対象セル背景色</summary>
