@@ -172,8 +172,8 @@ Public Class IndexFileController
 
         If Not String.IsNullOrEmpty(物件名) Then
             ' Filters combine with AND and run lazily, so the result reflects the document at
-            ' enumeration time. Like treats characters such as ?, # and [ in the search text as
-            ' pattern characters.
+            ' enumeration time. Like treats characters such as ? and # in the search text as
+            ' pattern characters, while [ is matched as itself.
             query = query.Where(Function(x) x.<物件名>.Value Like GetSearchString(物件名))
         End If
         If Not String.IsNullOrEmpty(建築主名) Then
@@ -258,7 +258,7 @@ Public Class IndexFileController
     ''' </summary>
     Private Shared Function GetSearchString(searchString As String) As String
         If Not String.IsNullOrEmpty(searchString) Then
-            Return "*" + searchString.Trim() + "*"
+            Return "*" + searchString.Trim().Replace("[", "[[]") + "*"
         Else
             Return "*"
         End If
@@ -344,7 +344,7 @@ Public Class IndexFileController
     Public Function Check物件名(ByVal 物件名 As String, Optional ByVal 物件ID As String = "") As Boolean
         ' This is an exact name match, unlike the partial matching in Search物件, and the given 物件ID
         ' is excluded from the check.
-        Return _doc.XPathSelectElements(String.Format("//物件[物件名='{0}'][物件ID!='{1}']", 物件名, 物件ID)).Count() > 0
+        Return _doc.Descendants("物件").Where(Function(x) x.<物件名>.Value = 物件名 AndAlso x.<物件ID>.Value <> 物件ID).Count() > 0
     End Function
 
     ''' <summary>

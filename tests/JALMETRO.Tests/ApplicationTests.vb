@@ -131,7 +131,7 @@ Public Class ApplicationTests
     <Fact>
     Public Sub SearchFindsPropertyByEachCondition()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim app = NewApplication("検索" & tag)
+        Dim app = NewApplication("検索[" & tag)
         With app.計画書.第二面
             .建築主.氏名 = "主" & tag : .代理者.氏名 = "代" & tag : .設計者.氏名 = "設" & tag
         End With
@@ -141,7 +141,7 @@ Public Class ApplicationTests
 
         Dim index As New IndexFileController
         Dim hits = Function(r As IEnumerable(Of XElement)) r.Select(Function(x) x.<物件ID>.Value).ToList()
-        Assert.Equal({app.物件ID}, hits(index.Search物件(tag, "", "", "", "", "")))
+        Assert.Equal({app.物件ID}, hits(index.Search物件("[" & tag, "", "", "", "", "")))
         Assert.Equal({app.物件ID}, hits(index.Search物件("", "主" & tag, "", "", "", "")))
         Assert.Equal({app.物件ID}, hits(index.Search物件("", "", "代" & tag, "", "", "")))
         Assert.Equal({app.物件ID}, hits(index.Search物件("", "", "", "設" & tag, "", "")))
@@ -336,7 +336,7 @@ Public Class ApplicationTests
 
     <Fact>
     Public Sub DuplicateNameCheckIsExactAndSkipsTheOwnProperty()
-        Dim name = "重複" & Guid.NewGuid().ToString("N")
+        Dim name = "重複'" & Guid.NewGuid().ToString("N")
         Dim app = NewApplication(name)
         Save(app)
 
