@@ -27,7 +27,7 @@ Public Class JapaneseCalendarControl
 
     Public Sub SetValue(ByVal tmpDate As DateTime?)
         If tmpDate.HasValue = True Then
-            CalendarJpTextBox.Text = (tmpDate.ToString)
+            CalendarJpTextBox.Text = CommonTools.DateFormat(tmpDate.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture))
         Else
             CalendarJpTextBox.Text = String.Empty
         End If
@@ -61,6 +61,7 @@ Public Class JapaneseCalendarControl
                     cc.CalendarDate.Month.ToString.PadLeft(2, "0"c) & _
                     cc.CalendarDate.Day.ToString.PadLeft(2, "0"c))
             End If
+            cc.Dispose()
             cc = Nothing
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
