@@ -404,8 +404,9 @@ Public Class NormalDataGridView
         End Sub
 
         ''' <summary>
-        ''' The base Clone copies only the base column properties, so Mask has to be copied here.
-        ''' Without this, columns copied by the designer or by code lose their mask.
+        ''' The base Clone copies only the base column properties, so Mask and ImeMode have to be
+        ''' copied here. Without this, columns copied by the designer or by code lose their mask and
+        ''' IME mode.
         ''' </summary>
         Public Overrides Function Clone() As Object
             Dim dataGridViewColumn As CustomMaskedTextBoxColumn =
@@ -413,6 +414,7 @@ Public Class NormalDataGridView
 
             'あらかじめセルに書式を設定しておく
             dataGridViewColumn.Mask = Mask
+            dataGridViewColumn.ImeMode = ImeMode
 
             Return dataGridViewColumn
         End Function
