@@ -10,7 +10,11 @@ Public Class NumberTextBox
     Public Property IntegerValue() As Integer?
         Get
             If String.IsNullOrEmpty(Me.Text) = False AndAlso IsNumeric(Me.Text) = True Then
-                Return Convert.ToInt32(Me.Text)
+                Dim decimalText As Decimal = Convert.ToDecimal(Me.Text)
+                If decimalText <> Decimal.Truncate(decimalText) Then
+                    Return Nothing
+                End If
+                Return Convert.ToInt32(decimalText)
             Else
                 Return Nothing
             End If
