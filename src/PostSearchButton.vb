@@ -101,6 +101,7 @@ Public Class PostSearchButton
                         Me._linkTextBox3.Text = result.SelectedAddress.区町村
 
                     End If
+                    result.Dispose()
                     result = Nothing
 
             End Select
