@@ -103,12 +103,12 @@ Module ModTools
             asc += ByteCount(wordAt)
             If asc <= lineByte Then
                 result += wordAt
-                If wordAt = Environment.NewLine Or wordAt = vbCrLf Or wordAt = vbCr Then
+                If wordAt = Environment.NewLine Or wordAt = vbCrLf Or wordAt = vbCr Or wordAt = vbLf Then
                     asc = 0
                 End If
             Else
                 ' An overflowing line break is kept as it is, with no extra break added before it.
-                If wordAt = Environment.NewLine Or wordAt = vbCrLf Or wordAt = vbCr Then
+                If wordAt = Environment.NewLine Or wordAt = vbCrLf Or wordAt = vbCr Or wordAt = vbLf Then
                     result += wordAt
                     asc = 0
                 Else
