@@ -223,7 +223,7 @@ Partial Public Class 表紙_申請者
         Me.TextBox_申請者_3_会社名.Style = "font-family: ＭＳ 明朝; font-size: 8pt; text-align: left; vertical-align: middle; w" & _
             "hite-space: nowrap; ddo-char-set: 128"
         Me.TextBox_申請者_3_会社名.Text = Nothing
-        Me.TextBox_申請者_3_会社名.Top = 1.061024!
+        Me.TextBox_申請者_3_会社名.Top = 1.22441!
         Me.TextBox_申請者_3_会社名.Visible = False
         Me.TextBox_申請者_3_会社名.Width = 6.302756!
         '
@@ -406,7 +406,7 @@ Partial Public Class 表紙_申請者
         Me.TextBox_申請者_3_住所.Style = "font-family: ＭＳ 明朝; font-size: 8pt; text-align: left; vertical-align: middle; w" & _
             "hite-space: nowrap; ddo-char-set: 128"
         Me.TextBox_申請者_3_住所.Text = Nothing
-        Me.TextBox_申請者_3_住所.Top = 1.22441!
+        Me.TextBox_申請者_3_住所.Top = 1.061024!
         Me.TextBox_申請者_3_住所.Visible = False
         Me.TextBox_申請者_3_住所.Width = 6.302756!
         '
