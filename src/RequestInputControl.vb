@@ -197,8 +197,12 @@ Public Class RequestInputControl
                     bounds.Width += row.Cells(Column_ボタン.Name).Size.Width
                     bounds.X -= 2
                     bounds.Y -= 1
-                    e.Graphics.FillRectangle(New SolidBrush(e.CellStyle.BackColor), bounds)
-                    e.Graphics.DrawRectangle(New Pen(Me.MenuDataGridView.GridColor), bounds)
+                    Using brush As New SolidBrush(e.CellStyle.BackColor)
+                        e.Graphics.FillRectangle(brush, bounds)
+                    End Using
+                    Using pen As New Pen(Me.MenuDataGridView.GridColor)
+                        e.Graphics.DrawRectangle(pen, bounds)
+                    End Using
                     TextRenderer.DrawText(e.Graphics, e.FormattedValue.ToString(), e.CellStyle.Font, bounds, e.CellStyle.ForeColor, GlobalConst.GridHeaderBackColor, TextFormatFlags.VerticalCenter)
                 End If
 
@@ -594,6 +598,7 @@ Public Class RequestInputControl
             ' Shown modally, so the temp file still exists while the dialog reads it and is
             ' deleted only in Finally.
             dialog.ShowDialog()
+            dialog.Dispose()
 
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
@@ -685,6 +690,7 @@ Public Class RequestInputControl
                     saveData = saveData.Replace(ch, "$#")
                 End If
             Next
+            saveData = Regex.Replace(saveData, "[\uDB80-\uDBFF][\uDC00-\uDFFF]", Function(m As Match) If((Char.ConvertToUtf32(m.Value, 0) And &HFFFF) <= &HFFFD, "$#", m.Value))
             ' Parsing again makes sure the edited text is still well-formed XML before it is
             ' written.
             XDocument.Parse(saveData).Save(fileDialog.FileName)
@@ -703,12 +709,13 @@ Public Class RequestInputControl
         Try
             CloseCheckDialog()
 
-            Dim dialog As New 申請書データ読込ダイアログ(Me._申請書)
-            dialog.ShowDialog()
+            Using dialog As New 申請書データ読込ダイアログ(Me._申請書)
+                dialog.ShowDialog()
 
-            If dialog.ChangeInfo = False Then
-                Exit Sub
-            End If
+                If dialog.ChangeInfo = False Then
+                    Exit Sub
+                End If
+            End Using
 
             If Me._申請書.申請書種別 = 1 Then
                 '申請書種別が「計画変更（軽微変更(参考様式２)以外）」の場合
@@ -791,13 +798,15 @@ Public Class RequestInputControl
             controller.SaveEntityToXml(Me._申請書, tempFilePath, "プレビュー", False, CType(_initialEntity, Entity.申請書))
 
             '帳票の作成
-            Dim report As SectionDocument = getReport.Invoke(tempFilePath)
-            ' The report is renamed to the property name, an underscore and the report's own name,
-            ' for example "name_report".
-            report.Name = String.Format("{0}_{1}", Me._申請書.物件名, report.Name)
+            Using report As SectionDocument = getReport.Invoke(tempFilePath)
+                ' The report is renamed to the property name, an underscore and the report's own name,
+                ' for example "name_report".
+                report.Name = String.Format("{0}_{1}", Me._申請書.物件名, report.Name)
 
-            Dim dialog As New プレビューダイアログ(report)
-            dialog.ShowDialog()
+                Using dialog As New プレビューダイアログ(report)
+                    dialog.ShowDialog()
+                End Using
+            End Using
         Finally
             If File.Exists(tempFilePath) Then
                 File.Delete(tempFilePath)
