@@ -198,7 +198,11 @@ Public Class RequestInputIndexControl(Of T As {New, JALMETRO.Entity.IIndexable})
     '－－－－－－－－－－－－－－－－－－－－－－－－
     '入力フォームの生成処理
     Protected Overridable Sub SetControls(ByVal index As Integer)
+        Dim oldControls = InputFlowLayoutPanel.Controls.Cast(Of Control)().ToList()
         InputFlowLayoutPanel.Controls.Clear()
+        For Each oldControl In oldControls
+            oldControl.Dispose()
+        Next
 
         For i As Integer = 1 To IndexSize
             ' Number shown at position i of the page. Only numbers within StartNumber to EndNumber
@@ -265,11 +269,13 @@ Public Class RequestInputIndexControl(Of T As {New, JALMETRO.Entity.IIndexable})
             ' not empty make a page bold.
             Dim end_number As Integer = row.Index * _indexSize + 1 + _indexSize - 1
 
+            Dim oldFont = cell.Style.Font
             If _entityList.Where(Function(p) If(p.番号 >= start_number AndAlso p.番号 <= end_number, Not p.IsEmpty, False)).Count > 0 Then
                 cell.Style.Font = New Font(IndexDataGridView.Font, FontStyle.Bold)
             Else
                 cell.Style.Font = New Font(IndexDataGridView.Font, FontStyle.Regular)
             End If
+            If oldFont IsNot Nothing Then oldFont.Dispose()
 
             If row.Index = CurrentIndex Then cell.Selected = True
         Next
