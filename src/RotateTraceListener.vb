@@ -33,11 +33,13 @@ Public Class RotateTraceListener
         ' True appends to the file. The file is opened and closed for every line, so no handle is
         ' held between calls.
         Dim sw As New System.IO.StreamWriter(filepath, True)
+        Try
+            sw.WriteLine(message)
 
-        sw.WriteLine(message)
-
-        sw.Flush()
-        sw.Close()
+            sw.Flush()
+        Finally
+            sw.Close()
+        End Try
 
     End Sub
 
