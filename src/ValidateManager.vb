@@ -555,7 +555,7 @@ Public Class ValidateManager
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Function ConvertItemName(ByVal name As String) As String
-        If name.IndexOf("申請者") > 0 Then
+        If name.IndexOf("申請者") >= 0 Then
             ' The 申請者 label depends on 判定区分 and 申請書種別.
             If GlobalConst.Get判定区分(_baseInfo.判定区分) = 2 AndAlso _baseInfo.申請書種別 <> 3 Then
                 name = name.Replace("申請者", "通知者官職")
@@ -563,19 +563,19 @@ Public Class ValidateManager
                 name = name.Replace("申請者", "提出者又は申請者")
             End If
         End If
-        If name.IndexOf("計画変更_変更計画書") > 0 Then
+        If name.IndexOf("計画変更_変更計画書") >= 0 Then
             name = name.Replace("計画変更_変更計画書", "計画変更")
         End If
-        If name.IndexOf("計画変更_軽微変更該当証明申請書") > 0 Then
+        If name.IndexOf("計画変更_軽微変更該当証明申請書") >= 0 Then
             name = name.Replace("計画変更_軽微変更該当証明申請書", "軽微変更")
         End If
-        If name.IndexOf("基準省令附則第3条の適用の有無") > 0 Then
+        If name.IndexOf("基準省令附則第3条の適用の有無") >= 0 Then
             name = name.Replace("基準省令附則第3条の適用の有無", "基準省令附則第3条又は令和4年改正基準省令附則第2項の適用の有無")
         End If
-        If name.IndexOf("代理者/建築士事務所名_事務所名") > 0 Then
+        If name.IndexOf("代理者/建築士事務所名_事務所名") >= 0 Then
             name = name.Replace("代理者/建築士事務所名_事務所名", "代理者/勤務先")
         End If
-        If name.IndexOf("基準省令第4条第3項に掲げる数値の区分等") > 0 Then
+        If name.IndexOf("基準省令第4条第3項に掲げる数値の区分等") >= 0 Then
             name = name.Replace("基準省令第4条第3項に掲げる数値の区分等", "住宅共用部分の評価の有無（基準省令第4条第3項に掲げる数値の区分等）")
         End If
         Return name
@@ -668,6 +668,9 @@ Public Class ValidateManager
                 ' The expected value may list several alternatives separated by commas.
                 If Not requireElement Is Nothing AndAlso Not String.IsNullOrEmpty(requireElement.Value) AndAlso Array.IndexOf(requireValues, requireElement.Value) >= 0 Then
                     retVal = True
+                ElseIf requireElement Is Nothing Then
+                    retVal = False
+                    Exit For
                 ElseIf kvp.Value.StartsWith("!") AndAlso kvp.Value.Length >= 2 _
                 AndAlso requireElement.Value <> kvp.Value.Substring(1) Then
                     ''「!」不一致
@@ -723,7 +726,7 @@ Public Class ValidateManager
             Dim requireKey As String = ve.LeastOneMatchValue
             For Each matchKey As String In ve.LeastOneMatch.Split("^"c)
                 Dim requireElement As XElement = ve.Element.Document.Root.XPathSelectElement("//" & matchKey)
-                If requireElement.Value = requireKey Then
+                If requireElement IsNot Nothing AndAlso requireElement.Value = requireKey Then
                     retVal = True
                     Exit For
                 End If
@@ -813,7 +816,7 @@ Public Class ValidateManager
     Private Function ValidateRowCount(ByVal ve As ValidateManager.ValidateElement) As String
         ' 行数検査
         Dim currentRow As Integer = 1
-        For Each c As Char In ve.Element.Value
+        For Each c As Char In ve.Element.Value.Replace(vbCrLf, vbLf)
             If c = vbCr OrElse c = vbLf OrElse c = vbCrLf OrElse c = Environment.NewLine Then
                 currentRow += 1
             End If
@@ -947,7 +950,7 @@ Public Class ValidateManager
                         ' The first element with that name anywhere in the document is used.
                         ' Setting "Enable" changes only this temporary wrapper, and it overrides a
                         ' "Disable" attribute.
-                        If ve.Element.Document.Root.Descendants(chVe.TriggerKey).FirstOrDefault.Value <> chVe.TriggerValue Then
+                        If CType(ve.Element.Document.Root.Descendants(chVe.TriggerKey).FirstOrDefault, String) <> chVe.TriggerValue Then
                             chVe.InputTrigger = "Enable"
                         End If
                     End If
@@ -1072,8 +1075,8 @@ Public Class ValidateManager
                 If ele IsNot ve.Element Then
                     nameList.Add(ele.Name.LocalName)
                 End If
-                If GetAttributeValue(ve.Define.Parent.Descendants(ele.Name.LocalName).FirstOrDefault, "DataType") = "Boolean" AndAlso ele.Value <> "0" _
-                OrElse Not String.IsNullOrEmpty(ele.Value) Then
+                If Not String.IsNullOrEmpty(ele.Value) AndAlso (GetAttributeValue(ve.Define.Parent.Descendants(ele.Name.LocalName).FirstOrDefault, "DataType") <> "Boolean" _
+                OrElse ele.Value <> "0") Then
                     flg = True
                     Exit For
                 End If
