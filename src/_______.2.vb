@@ -151,8 +151,12 @@ Public Class 申請書一覧画面
                 ' shows inside the merged span.
                 rect.X -= 1
                 rect.Y -= 1
-                e.Graphics.FillRectangle((New SolidBrush(e.CellStyle.BackColor)), rect)
-                e.Graphics.DrawRectangle((New Pen(RequestDataGridView.GridColor)), rect)
+                Using backBrush As New SolidBrush(e.CellStyle.BackColor)
+                    e.Graphics.FillRectangle(backBrush, rect)
+                End Using
+                Using gridPen As New Pen(RequestDataGridView.GridColor)
+                    e.Graphics.DrawRectangle(gridPen, rect)
+                End Using
                 TextRenderer.DrawText(e.Graphics, e.FormattedValue.ToString(), e.CellStyle.Font, rect, e.CellStyle.ForeColor, GlobalConst.GridHeaderBackColor, TextFormatFlags.VerticalCenter)
 
             End If
