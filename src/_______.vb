@@ -238,6 +238,7 @@ Public Class マスタ設定画面
                     ' The property is cleared after its values are copied, so the row no longer
                     ' depends on the dialog's object.
                     Form.BuildingOwner = Nothing
+                    Form.Dispose()
 
                 End If
 
@@ -332,6 +333,7 @@ Public Class マスタ設定画面
                     BuildingAgent = Nothing
                     ReturnData = Nothing
                     Form.BuildingAgent = Nothing
+                    Form.Dispose()
 
                 End If
 
@@ -370,6 +372,7 @@ Public Class マスタ設定画面
             ' One handler serves both import buttons, and the dialog is given this screen.
             Dim Form As New マスタインポートダイアログ(Me)
             Form.ShowDialog()
+            Form.Dispose()
 
         Catch ex As Exception
 
@@ -561,15 +564,16 @@ Public Class マスタ設定画面
         If DialogResult.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             ' This encoding applies to the entry names written into the archive.
-            Dim ZipFile As New Ionic.Zip.ZipFile(GlobalConst.ApplicationZipEncoding)
-            ZipFile.CompressionLevel = Ionic.Zlib.CompressionLevel.BestCompression
-            ' String.Empty puts each file at the root of the archive rather than under its full
-            ' folder path.
-            ZipFile.AddFile(AppSettings.GetFilePath_マスタデータ_建築主, String.Empty)
-            ZipFile.AddFile(AppSettings.GetFilePath_マスタデータ_代理者_設計者, String.Empty)
-            ' The archive is saved to the path chosen in the dialog. The extension comes from the
-            ' filter.
-            ZipFile.Save(DialogResult.FileName)
+            Using ZipFile As New Ionic.Zip.ZipFile(GlobalConst.ApplicationZipEncoding)
+                ZipFile.CompressionLevel = Ionic.Zlib.CompressionLevel.BestCompression
+                ' String.Empty puts each file at the root of the archive rather than under its full
+                ' folder path.
+                ZipFile.AddFile(AppSettings.GetFilePath_マスタデータ_建築主, String.Empty)
+                ZipFile.AddFile(AppSettings.GetFilePath_マスタデータ_代理者_設計者, String.Empty)
+                ' The archive is saved to the path chosen in the dialog. The extension comes from the
+                ' filter.
+                ZipFile.Save(DialogResult.FileName)
+            End Using
 
             MessageBox.Show("エクスポートが完了しました。", "マスタエクスポート", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
