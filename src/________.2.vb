@@ -68,6 +68,7 @@ Public Class メニュー選択画面
             SetActiveMenuColor(dialog)
             dialog.ShowDialog()
             dialog.Close()
+            dialog.Dispose()
             dialog = Nothing
             SetActiveMenuColor(Nothing)
         Catch ex As Exception
