@@ -120,7 +120,9 @@ Public Class コピーダイアログ(Of T As {JALMETRO.Entity.IIndexable, New})
 
             Next
 
-            _entityList = _entityList.OrderBy(Function(p) p.番号).ToList()
+            Dim sortedList As List(Of T) = _entityList.OrderBy(Function(p) p.番号).ToList()
+            _entityList.Clear()
+            _entityList.AddRange(sortedList)
 
             ' Only a completed copy reports OK. The Close button leaves no OK result.
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
@@ -181,7 +183,7 @@ Public Class コピーダイアログ(Of T As {JALMETRO.Entity.IIndexable, New})
             For tempCount As Integer = startNumber.Value To endNumber.Value
                 If Not _entityList.Exists(Function(p) p.番号.HasValue AndAlso p.番号.Value = tempCount) Then
                     MessageBox.Show("コピー先のデータが存在しません。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                    TextBox_コピー元.Focus()
+                    TextBox_コピー先_From.Focus()
                     Return False
                 End If
             Next
