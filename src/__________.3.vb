@@ -83,25 +83,25 @@ Public Class プレビューダイアログ
 #Region "ExportPdf"
     Private Sub ExportPdfButtonClick(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            Dim saveFileDialog1 As New SaveFileDialog
-            saveFileDialog1.Filter = "PDFファイル(*.pdf)|*.pdf"
-            saveFileDialog1.RestoreDirectory = True
-            ' Invalid file-name characters are stripped from the report name so the suggested file
-            ' name is accepted.
-            saveFileDialog1.FileName = CommonTools.RemoveInvalidFileNameChar(_reportDoc.Name) & ".pdf"
+            Using saveFileDialog1 As New SaveFileDialog
+                saveFileDialog1.Filter = "PDFファイル(*.pdf)|*.pdf"
+                saveFileDialog1.RestoreDirectory = True
+                ' Invalid file-name characters are stripped from the report name so the suggested file
+                ' name is accepted.
+                saveFileDialog1.FileName = CommonTools.RemoveInvalidFileNameChar(_reportDoc.Name) & ".pdf"
 
-            If saveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                Dim caption As String = "PDF出力"
-                ' The success message is shown only after Export returns. Using releases the
-                ' exporter even if it throws.
-                Using pdf As New GrapeCity.ActiveReports.Export.Pdf.Section.PdfExport()
+                If saveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                    Dim caption As String = "PDF出力"
+                    ' The success message is shown only after Export returns. Using releases the
+                    ' exporter even if it throws.
+                    Using pdf As New GrapeCity.ActiveReports.Export.Pdf.Section.PdfExport()
 
-                    pdf.Version = GrapeCity.ActiveReports.Export.Pdf.Section.PdfVersion.Pdf17
-                    pdf.Export(_reportDoc, saveFileDialog1.FileName)
-                    MessageBox.Show("ファイルを保存しました。", caption, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                End Using
-            End If
-            saveFileDialog1.Dispose()
+                        pdf.Version = GrapeCity.ActiveReports.Export.Pdf.Section.PdfVersion.Pdf17
+                        pdf.Export(_reportDoc, saveFileDialog1.FileName)
+                        MessageBox.Show("ファイルを保存しました。", caption, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End Using
+                End If
+            End Using
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
         End Try
