@@ -209,6 +209,7 @@ Public Class マスタ参照ダイアログ
         Call ClearDatagrid()
 
         Dim rowCount As Integer = 0
+        Dim queryIndex As Integer = 0
         If Me._myQuery IsNot Nothing Then
             With Me.MasterDataGridView
                 For Each elm As System.Xml.Linq.XElement In Me._myQuery
@@ -230,9 +231,11 @@ Public Class マスタ参照ダイアログ
                         End Select
 
                         ' rowCount only counts rows that were added, so it matches the grid row.
-                        .Rows(rowCount).Cells(Me.IndexColumn.Name).Value = rowCount
+                        ' The index column holds the entry's position in the query itself.
+                        .Rows(rowCount).Cells(Me.IndexColumn.Name).Value = queryIndex
                         rowCount += 1
                     End If
+                    queryIndex += 1
                 Next elm
             End With
         End If

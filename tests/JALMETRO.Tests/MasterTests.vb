@@ -234,7 +234,7 @@ Public Class MasterTests
     <Fact>
     Public Sub ReferenceFillsTheOwnerFormFromTheChosenMasterRow()
         Using OwnDataPath()
-            File.WriteAllText(AppSettings.GetFilePath_マスタデータ_建築主(), Owners)
+            File.WriteAllText(AppSettings.GetFilePath_マスタデータ_建築主(), Owners.Replace("<NewDataSet>", "<NewDataSet><建築主><氏名 /></建築主>"))
             Dim form As New 入力フォーム_建築主()
             Using driver As New OptModalDriver()
                 driver.OnDialog = Sub(f) Pick(f, 1)
