@@ -129,16 +129,16 @@ Public Class 印刷ダイアログ_計画書
 
             Dim previewForm = New プレビューダイアログ(_reportDoc)
             previewForm.ShowDialog()
-
-            ' Clears the pages so the next preview, print or export does not append to pages from
-            ' this run.
-            _reportDoc.Pages.Clear()
+            previewForm.Dispose()
 
         Catch ex As GrapeCity.ActiveReports.ReportException
             MessageBox.Show(ex.Message, "印刷", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As System.Exception
             ErrorCatch.OnError(ex, True)
         Finally
+            ' Clears the pages so the next preview, print or export does not append to pages from
+            ' this run.
+            _reportDoc.Pages.Clear()
             Me.Cursor = Cursors.Default
             Me.Enabled = True
         End Try
@@ -169,12 +169,12 @@ Public Class 印刷ダイアログ_計画書
                 _reportDoc.Printer.PrinterSettings = printDialog.PrinterSettings
                 CreatePages()
                 _reportDoc.Print(False, False, False)
-                _reportDoc.Pages.Clear()
             End If
 
         Catch ex As System.Exception
             ErrorCatch.OnError(ex, True)
         Finally
+            _reportDoc.Pages.Clear()
             Me.Cursor = Cursors.Default
         End Try
     End Sub
@@ -483,9 +483,7 @@ Public Class 印刷ダイアログ_計画書
         ' Later reports do not change them.
         If _reportDoc.Pages.Count = 0 Then
             _reportDoc.Printer.PaperKind = addPage.PageSettings.PaperKind
-            If addPage.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape Then
-                _reportDoc.Printer.Landscape = True
-            End If
+            _reportDoc.Printer.Landscape = (addPage.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape)
         End If
 
         ' Pages are appended in the order CreatePages calls this, so the output order is fixed
