@@ -423,9 +423,10 @@ Public Class 申請書インポートダイアログ
                     End If
 
                     '新しいバージョンのファイルを取り込もうとした場合は独自にエラーを出す
-                    If GlobalConst.ApplicationVersion.CompareTo(elem.Elements("基本情報").Elements("バージョン").Value) < 0 Then
+                    If バージョン比較(GlobalConst.ApplicationVersion, elem.Elements("基本情報").Elements("バージョン").Value) < 0 Then
                         ' Reached when the file's バージョン sorts after this application's version.
-                        ' The comparison is on strings, so "1.10" sorts before "1.9". A missing
+                        ' Numeric versions are compared component by component, so "1.10" sorts
+                        ' after "1.9"; other values are compared as strings. A missing
                         ' バージョン element gives Nothing, which every string compares greater than,
                         ' so no prompt appears.
                         If MessageBox.Show("このファイルは新しいバージョンのツールで作成されているため、インポートによってデータが欠損する可能性があります。" & vbCrLf & _
@@ -601,10 +602,20 @@ Public Class 申請書インポートダイアログ
             End If
 
             fm.Close()
+            fm.Dispose()
             fm = Nothing
 
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
         End Try
     End Sub
+
+    Private Shared Function バージョン比較(ByVal a As String, ByVal b As String) As Integer
+        Dim va As Version = Nothing
+        Dim vb As Version = Nothing
+        If Version.TryParse(a, va) AndAlso Version.TryParse(b, vb) Then
+            Return va.CompareTo(vb)
+        End If
+        Return a.CompareTo(b)
+    End Function
 End Class
