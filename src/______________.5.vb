@@ -81,11 +81,12 @@ Public Class 入力フォーム_代理者_設計者
 
     Private Sub Button_参照_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_参照.Click
         Try
-            Dim ダイアログ = New JALMETRO.マスタ参照ダイアログ(1)
-            ' Fields change only on OK. Cancel leaves the input as it is.
-            If ダイアログ.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Me.SetValues(ダイアログ.代理者_設計者)
-            End If
+            Using ダイアログ = New JALMETRO.マスタ参照ダイアログ(1)
+                ' Fields change only on OK. Cancel leaves the input as it is.
+                If ダイアログ.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Me.SetValues(ダイアログ.代理者_設計者)
+                End If
+            End Using
         Catch ex As Exception
             '例外処理
             JALMETRO.ErrorCatch.OnError(ex, True)
@@ -97,8 +98,9 @@ Public Class 入力フォーム_代理者_設計者
             ' Applies the empty-form reset before the values are taken for the registration
             ' dialog.
             ResetTextControl()
-            Dim ダイアログ = New JALMETRO.マスタ登録ダイアログ_代理者_設計者(Me.GetValues(), 1)
-            ダイアログ.ShowDialog()
+            Using ダイアログ = New JALMETRO.マスタ登録ダイアログ_代理者_設計者(Me.GetValues(), 1)
+                ダイアログ.ShowDialog()
+            End Using
         Catch ex As Exception
             '例外処理
             JALMETRO.ErrorCatch.OnError(ex, True)
