@@ -53,8 +53,6 @@ Public Class マスタ登録ダイアログ_建築主
                 SaveButton.Text = "適用"
                 '上書保存ボタンは、適用のみの場合は必要なし
                 InscriptionButton.Visible = False
-                ' In apply mode no row is a save target, so no cell is left looking selected.
-                RegisteredDataGridView.CurrentCell = Nothing
 
             Else
                 SaveButton.Text = "新規保存"
@@ -105,6 +103,18 @@ Public Class マスタ登録ダイアログ_建築主
 
     End Sub
 
+
+    Private Sub マスタ登録ダイアログ_建築主_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+        Try
+            If _callFlag = 0 Then
+                ' In apply mode no row is a save target, so no cell is left looking selected.
+                RegisteredDataGridView.CurrentCell = Nothing
+                RegisteredDataGridView.ClearSelection()
+            End If
+        Catch ex As Exception
+            ErrorCatch.OnError(ex, True)
+        End Try
+    End Sub
 
     '上書き保存ボタンの処理
     Private Sub InscriptionButton_Click(sender As Object, e As System.EventArgs) Handles InscriptionButton.Click

@@ -46,8 +46,6 @@ Public Class マスタ登録ダイアログ_代理者_設計者
             If _callFlag = 0 Then
                 SaveButton.Text = "適用"
                 InscriptionButton.Visible = False
-                ' In apply mode no row is preselected.
-                RegisteredDataGridView.CurrentCell = Nothing
             Else
                 SaveButton.Text = "新規保存"
             End If
@@ -78,6 +76,18 @@ Public Class マスタ登録ダイアログ_代理者_設計者
             Else
                 ' The first row is the default overwrite target until a cell is clicked.
                 _IndexRow = RegisteredDataGridView.Rows(0)
+            End If
+        Catch ex As Exception
+            ErrorCatch.OnError(ex, True)
+        End Try
+    End Sub
+
+    Private Sub マスタ登録ダイアログ_代理者_設計者_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
+            If _callFlag = 0 Then
+                ' In apply mode no row is preselected.
+                RegisteredDataGridView.CurrentCell = Nothing
+                RegisteredDataGridView.ClearSelection()
             End If
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
