@@ -315,6 +315,7 @@ Partial Public Class 申請書作成画面_計画書_第五面
                 ' cut through strCut with a limit of 100, and can still be edited afterwards.
                 Me.TextBox_非住宅部分の用途_概要_1.Text = strCut(frm.Selected.Value, 100)
             End If
+            frm.Dispose()
             frm = Nothing
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
@@ -329,6 +330,7 @@ Partial Public Class 申請書作成画面_計画書_第五面
                 Me.Label_非住宅部分の用途_区分_2.Text = frm.Selected.Key
                 Me.TextBox_非住宅部分の用途_概要_2.Text = strCut(frm.Selected.Value, 100)
             End If
+            frm.Dispose()
             frm = Nothing
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
@@ -343,6 +345,7 @@ Partial Public Class 申請書作成画面_計画書_第五面
                 Me.Label_非住宅部分の用途_区分_3.Text = frm.Selected.Key
                 Me.TextBox_非住宅部分の用途_概要_3.Text = strCut(frm.Selected.Value, 100)
             End If
+            frm.Dispose()
             frm = Nothing
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
@@ -357,6 +360,7 @@ Partial Public Class 申請書作成画面_計画書_第五面
                 Me.Label_非住宅部分の用途_区分_4.Text = frm.Selected.Key
                 Me.TextBox_非住宅部分の用途_概要_4.Text = strCut(frm.Selected.Value, 100)
             End If
+            frm.Dispose()
             frm = Nothing
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
