@@ -6,17 +6,17 @@ Partial Public Class 申請書作成画面_計画書_第五面
 
         Try
 
-            Dim NDD As New 用途区分選択ダイアログ
-            NDD.ShowDialog(Me)
+            Using NDD As New 用途区分選択ダイアログ
+                NDD.ShowDialog(Me)
 
-            ' On cancel, the current category and overview are left unchanged.
-            If NDD.IsCancel = False Then
-                Label_非住宅部分の用途_区分_5.Text = NDD.Selected.Key
-                ' The overview is capped at 100 characters. For example, a 150-character
-                ' description keeps its first 100, and a null or empty value gives an empty box.
-                TextBox_非住宅部分の用途_概要_5.Text = strCut(NDD.Selected.Value, 100)
-            End If
-            NDD = Nothing
+                ' On cancel, the current category and overview are left unchanged.
+                If NDD.IsCancel = False Then
+                    Label_非住宅部分の用途_区分_5.Text = NDD.Selected.Key
+                    ' The overview is capped at 100 characters. For example, a 150-character
+                    ' description keeps its first 100, and a null or empty value gives an empty box.
+                    TextBox_非住宅部分の用途_概要_5.Text = strCut(NDD.Selected.Value, 100)
+                End If
+            End Using
 
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
