@@ -292,44 +292,47 @@ Public Class 申請書作成画面_計画書_第四面
 
         'イメージバインド処理 画像を別ストリームにする(後で解放する)
         Dim imageStream1 As FileStream = Nothing
-        'フルパスを取得
-        Dim path1 As String = _申請書_計画書.計画書.第四面.付近見取図.ファイル名
-        'pathが存在するか
-        If System.IO.File.Exists(path1) Then
-            ' The stream stays open until after Run, because an image from Image.FromStream needs
-            ' its source stream for as long as it is drawn. FileShare.Delete lets the file be
-            ' deleted while the report holds it.
-            imageStream1 = New FileStream(path1, FileMode.Open, FileAccess.Read, FileShare.Delete)
-            rpt_4men.Picture_付近見取図.Image = Image.FromStream(imageStream1)
-            ' When CheckReportImageSize returns True the picture is clipped at its own size;
-            ' otherwise it is zoomed into the report frame.
-            rpt_4men.Picture_付近見取図.SizeMode = If(CheckReportImageSize(rpt_4men.Picture_付近見取図.Image), _
-            GrapeCity.ActiveReports.SectionReportModel.SizeModes.Clip, GrapeCity.ActiveReports.SectionReportModel.SizeModes.Zoom)
-
-        End If
-
         Dim imageStream2 As FileStream = Nothing
-        Dim path2 As String = _申請書_計画書.計画書.第四面.配置図.ファイル名
-        If File.Exists(path2) Then
-            imageStream2 = New FileStream(path2, FileMode.Open, FileAccess.Read, FileShare.Delete)
-            rpt_4men.Picture_配置図.Image = Image.FromStream(imageStream2)
-            rpt_4men.Picture_配置図.SizeMode = If(CheckReportImageSize(rpt_4men.Picture_配置図.Image), _
-            GrapeCity.ActiveReports.SectionReportModel.SizeModes.Clip, GrapeCity.ActiveReports.SectionReportModel.SizeModes.Zoom)
+        Try
+            'フルパスを取得
+            Dim path1 As String = _申請書_計画書.計画書.第四面.付近見取図.ファイル名
+            'pathが存在するか
+            If System.IO.File.Exists(path1) Then
+                ' The stream stays open until after Run, because an image from Image.FromStream needs
+                ' its source stream for as long as it is drawn. FileShare.Delete lets the file be
+                ' deleted while the report holds it.
+                imageStream1 = New FileStream(path1, FileMode.Open, FileAccess.Read, FileShare.Delete)
+                rpt_4men.Picture_付近見取図.Image = Image.FromStream(imageStream1)
+                ' When CheckReportImageSize returns True the picture is clipped at its own size;
+                ' otherwise it is zoomed into the report frame.
+                rpt_4men.Picture_付近見取図.SizeMode = If(CheckReportImageSize(rpt_4men.Picture_付近見取図.Image), _
+                GrapeCity.ActiveReports.SectionReportModel.SizeModes.Clip, GrapeCity.ActiveReports.SectionReportModel.SizeModes.Zoom)
 
-        End If
+            End If
 
-        ' Both pictures must be bound before Run, because Run renders the pages from the current
-        ' control state.
-        rpt_4men.Run()
+            Dim path2 As String = _申請書_計画書.計画書.第四面.配置図.ファイル名
+            If File.Exists(path2) Then
+                imageStream2 = New FileStream(path2, FileMode.Open, FileAccess.Read, FileShare.Delete)
+                rpt_4men.Picture_配置図.Image = Image.FromStream(imageStream2)
+                rpt_4men.Picture_配置図.SizeMode = If(CheckReportImageSize(rpt_4men.Picture_配置図.Image), _
+                GrapeCity.ActiveReports.SectionReportModel.SizeModes.Clip, GrapeCity.ActiveReports.SectionReportModel.SizeModes.Zoom)
 
-        reportDocument.Pages.AddRange(rpt_4men.Document.Pages)
-        ' Close the streams only once the pages are built and copied into reportDocument.
-        If imageStream1 IsNot Nothing Then
-            imageStream1.Close()
-        End If
-        If imageStream2 IsNot Nothing Then
-            imageStream2.Close()
-        End If
+            End If
+
+            ' Both pictures must be bound before Run, because Run renders the pages from the current
+            ' control state.
+            rpt_4men.Run()
+
+            reportDocument.Pages.AddRange(rpt_4men.Document.Pages)
+        Finally
+            ' Close the streams only once the pages are built and copied into reportDocument.
+            If imageStream1 IsNot Nothing Then
+                imageStream1.Close()
+            End If
+            If imageStream2 IsNot Nothing Then
+                imageStream2.Close()
+            End If
+        End Try
 
         Return reportDocument
 
