@@ -75,7 +75,7 @@ Public Class マスタ登録ダイアログ_建築主
                         'データ追加
                         .Rows.Add()
                         ' Overwrite later reads this No. as the 1-based position of the record
-                        ' among the file's 建築主 elements.
+                        ' among the listed (non-empty) 建築主 elements.
                         .Rows(cnt).Cells(番号.Name).Value = cnt + 1
                         .Rows(cnt).Cells(会社名.Name).Value = element.<会社名>.Value
                         .Rows(cnt).Cells(氏名.Name).Value = element.<氏名>.Value
@@ -216,12 +216,12 @@ Public Class マスタ登録ダイアログ_建築主
                 If SaveOrInscript = 0 Then
                     '上書き保存の場合
                     Dim 上書き選択行 As Integer = CommonTools.ValInt(_IndexRow.Cells(0).Value)
+                    ' No. counts only the listed (non-empty) records. For No. 3, the new record goes
+                    ' in after the third listed record, which is then removed.
+                    Dim 上書き対象 As XElement = doc.Elements("建築主").Where(Function(n) Not String.IsNullOrEmpty(n.Value))(上書き選択行 - 1)
                     '上書き保存の場合は、新規レコード追加後、選択されていた番号のレコードを削除する
-                    doc.Elements("建築主")(上書き選択行 - 1).AddAfterSelf(CreateLiteral(SaveOrInscript))
-                    ' Elements is queried again. The old record is still at this index because the
-                    ' new one went after it. For No. 3, the new record goes in at index 3, index 2
-                    ' is removed, and the new one moves to index 2.
-                    doc.Elements("建築主")(上書き選択行 - 1).Remove()
+                    上書き対象.AddAfterSelf(CreateLiteral(SaveOrInscript))
+                    上書き対象.Remove()
 
                 Else
                     '空の初期値のみが登録されている場合は、削除する

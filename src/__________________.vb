@@ -186,12 +186,13 @@ Public Class マスタ登録ダイアログ_代理者_設計者
         If MessageBox.Show(msg, "マスタ登録", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Dim xmlElement As XElement = XmlFileLoad()
             If SaveOrInscript = 0 Then
-                ' The row's No. is read back as a 1-based position among the 代理者等 elements. For
-                ' example, No. 3 replaces the element at index 2.
+                ' The row's No. is read back as a 1-based position among the listed (non-empty)
+                ' 代理者等 elements. For example, No. 3 replaces the listed element at index 2.
                 Dim Index As Integer = CommonTools.ValInt(_IndexRow.Cells(0).Value)
                 '上書き
-                xmlElement.Elements("代理者等")(Index - 1).AddAfterSelf(CreateLiteral(SaveOrInscript))
-                xmlElement.Elements("代理者等")(Index - 1).Remove()
+                Dim target As XElement = xmlElement.Elements("代理者等").Where(Function(n) Not String.IsNullOrEmpty(n.Value))(Index - 1)
+                target.AddAfterSelf(CreateLiteral(SaveOrInscript))
+                target.Remove()
             Else
                 ' If the file holds only one entry and every field in it is empty, that entry is
                 ' dropped first, so a new save does not leave a blank record ahead of it.

@@ -195,6 +195,7 @@ Public Class MasterTests
                 dialog.Show()
                 Run(dialog, "SaveButton_Click")
                 Assert.Equal({"山田太郎"}, Names(masterFile, "建築主"))
+                File.WriteAllText(masterFile, File.ReadAllText(masterFile).Replace("<建築主>", "<建築主><氏名 /></建築主><建築主>"))
 
                 dialog = New マスタ登録ダイアログ_建築主(New Entity.建築主 With {.氏名 = "山田花子", .会社名 = "山田建設"}, Enum_伏図編集表示モード.登録)
                 dialog.Show()
@@ -202,7 +203,7 @@ Public Class MasterTests
                 Assert.StartsWith("No.1 山田太郎 山田建設", driver.Messages.Last())
             End Using
 
-            Assert.Equal({"山田花子"}, Names(masterFile, "建築主"))
+            Assert.Equal({"", "山田花子"}, Names(masterFile, "建築主"))
         End Using
     End Sub
 
