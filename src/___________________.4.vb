@@ -193,6 +193,7 @@ Partial Public Class 申請書作成画面_計画書_第四面_集約版
                 ' to 100 characters. Cancelling leaves both unchanged.
                 TextBox_非住宅部分の用途_概要_1.Text = strCut(dialog.Selected.Value, 100)
             End If
+            dialog.Dispose()
             dialog = Nothing
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
@@ -207,6 +208,7 @@ Partial Public Class 申請書作成画面_計画書_第四面_集約版
                 Label_非住宅部分の用途_区分_2.Text = dialog.Selected.Key
                 TextBox_非住宅部分の用途_概要_2.Text = strCut(dialog.Selected.Value, 100)
             End If
+            dialog.Dispose()
             dialog = Nothing
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
@@ -221,6 +223,7 @@ Partial Public Class 申請書作成画面_計画書_第四面_集約版
                 Label_非住宅部分の用途_区分_3.Text = dialog.Selected.Key
                 TextBox_非住宅部分の用途_概要_3.Text = strCut(dialog.Selected.Value, 100)
             End If
+            dialog.Dispose()
             dialog = Nothing
         Catch ex As Exception
             ErrorCatch.OnError(ex, True)
