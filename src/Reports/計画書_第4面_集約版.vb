@@ -95,10 +95,9 @@ Partial Public Class 計画書_第4面_集約版
         Me.TextBox_非住宅部分の用途.Text = sb.ToString
 
         '建築物の用途
-        Dim tmp0 As String = ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/建築物の用途"))
         ' The codes are compared as exact strings, so "01" or " 1" match no case and mark nothing.
         ' Any code outside 1–4 also leaves every box unmarked.
-        Select Case tmp0
+        Select Case ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/建築物の用途"))
             Case "1"
                 'TextBox_建築物の用途_非住宅建築物
                 TextBox_建築物の用途_非住宅建築物.Text = "■"
@@ -114,10 +113,9 @@ Partial Public Class 計画書_第4面_集約版
         End Select
 
         '非住宅部分_適用した基準
-        Dim tmp1 As String = ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/非住宅部分/適用した基準"))
         ' Only codes 1–4 are handled. Any other value, including empty, leaves all four
         ' applied-standard boxes unmarked.
-        Select Case tmp1
+        Select Case ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/非住宅部分/適用した基準"))
             Case "1"
                 'TextBox_建築物のエネルギー消費性能_非住宅部分_適用した基準_1
                 TextBox_建築物のエネルギー消費性能_非住宅部分_適用した基準_1.Text = "■"
@@ -133,9 +131,8 @@ Partial Public Class 計画書_第4面_集約版
         End Select
 
         '非住宅部分_モデル建物法
-        Dim tmp3 As String = ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/非住宅部分/モデル建物法"))
         ' Only codes 1 and 2 are handled. Any other value marks neither model-building-method box.
-        Select Case tmp3
+        Select Case ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/非住宅部分/モデル建物法"))
             Case "1"
                 'TextBox_建築物のエネルギー消費性能_非住宅部分_モデル建物法_1
                 TextBox_建築物のエネルギー消費性能_非住宅部分_モデル建物法_1.Text = "■"
@@ -145,10 +142,9 @@ Partial Public Class 計画書_第4面_集約版
         End Select
 
         '住宅部分_外壁_窓等を通しての熱の損失の防止に関する事項_適用した基準
-        Dim tmp4 As String = ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/住宅部分_外壁_窓等を通しての熱の損失の防止に関する事項/適用した基準"))
         ' This field uses codes 1–7, with one text box for each code. Adding a code needs both a
         ' new box and a new case here.
-        Select Case tmp4
+        Select Case ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/住宅部分_外壁_窓等を通しての熱の損失の防止に関する事項/適用した基準"))
             Case "1"
                 TextBox_建築物のエネルギー消費性能_住宅部分_外壁_窓等を通しての熱の損失の防止に関する事項_適用した基準_1.Text = "■"
             Case "2"
@@ -166,9 +162,8 @@ Partial Public Class 計画書_第4面_集約版
         End Select
 
         '住宅部分_一次エネルギー消費量に関する事項_適用した基準
-        Dim tmpK1 As String = ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/住宅部分_一次エネルギー消費量に関する事項/適用した基準"))
         ' This field uses codes 1–5. Unlisted values mark nothing.
-        Select Case tmpK1
+        Select Case ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/住宅部分_一次エネルギー消費量に関する事項/適用した基準"))
             Case "1"
                 TextBox_建築物のエネルギー消費性能_住宅部分_一次エネルギー消費量に関する事項_適用した基準_1.Text = "■"
             Case "2"
@@ -182,27 +177,27 @@ Partial Public Class 計画書_第4面_集約版
         End Select
 
         ''住宅部分_一次エネルギー消費量に関する事項_基準省令第4条第3項に掲げる数値の区分等
-        Dim tmpK21 As String = ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/住宅部分_一次エネルギー消費量に関する事項/基準省令第4条第3項に掲げる数値の区分等"))
+        Dim 数値の区分等 As String = ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/住宅部分_一次エネルギー消費量に関する事項/基準省令第4条第3項に掲げる数値の区分等"))
         ' An empty code skips the lookup and leaves the text box unchanged.
-        If Not String.IsNullOrEmpty(tmpK21) Then
+        If Not String.IsNullOrEmpty(数値の区分等) Then
             ' The list file is read again every time this section formats. The ID goes into the
             ' XPath predicate unquoted, so it must be a bare value that can equal an Item's ID
             ' attribute. If no Item matches, XPathSelectElement returns Nothing and the next line
             ' throws, so a non-empty code must exist in the list.
-            Dim xElem = XElement.Load(AppSettings.GetFilePath_選択リスト()).XPathSelectElement(String.Format("./基準省令第4条第3項に掲げる数値の区分等/Item[@ID={0}]", tmpK21))
+            Dim xElem = XElement.Load(AppSettings.GetFilePath_選択リスト()).XPathSelectElement(String.Format("./基準省令第4条第3項に掲げる数値の区分等/Item[@ID={0}]", 数値の区分等))
             Me.TextBox_建築物のエネルギー消費性能_住宅部分_一次エネルギー消費量に関する事項_基準省令第4条第3項に掲げる数値の区分等.Text = xElem.Value
         End If
 
 
-        Dim tmpA1 As String = ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/外皮性能/外皮基準値_UA"))
-        Dim tmpA2 As String = ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/外皮性能/外皮基準値_HAC"))
+        Dim 外皮基準値_UA As String = ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/外皮性能/外皮基準値_UA"))
+        Dim 外皮基準値_HAC As String = ModTools.NothingToEmpty(ds.Field("建築物のエネルギー消費性能/外皮性能/外皮基準値_HAC"))
 
         ' Each reference value is replaced by "―" only when it is empty and the other one is
         ' present. For example, UA empty and HAC "6.7" shows "―" and "6.7". When both are empty,
         ' both boxes stay blank.
-        Me.TextBox_外皮性能集計表_外皮基準値_UA.Text = If(String.IsNullOrEmpty(tmpA1) AndAlso (Not String.IsNullOrEmpty(tmpA2)), "―", tmpA1)
+        Me.TextBox_外皮性能集計表_外皮基準値_UA.Text = If(String.IsNullOrEmpty(外皮基準値_UA) AndAlso (Not String.IsNullOrEmpty(外皮基準値_HAC)), "―", 外皮基準値_UA)
         ' This mirrors the UA rule, with the two values swapped.
-        Me.TextBox_外皮性能集計表_外皮基準値_HAC.Text = If(String.IsNullOrEmpty(tmpA2) AndAlso (Not String.IsNullOrEmpty(tmpA1)), "―", tmpA2)
+        Me.TextBox_外皮性能集計表_外皮基準値_HAC.Text = If(String.IsNullOrEmpty(外皮基準値_HAC) AndAlso (Not String.IsNullOrEmpty(外皮基準値_UA)), "―", 外皮基準値_HAC)
 
     End Sub
 
