@@ -131,22 +131,22 @@ Public Class 申請書一覧画面
             ' Reordering the columns breaks this merge.
             If e.ColumnIndex = 0 OrElse e.ColumnIndex = 2 OrElse e.ColumnIndex = 3 Then
 
-                Dim kyServerSize As Integer = 0
+                Dim mergedWidth As Integer = 0
                 If e.ColumnIndex = 0 Then
                     ' With the designer widths this is 30 + 320 + 1 = 351, so the label spans the
                     ' 申請書 column as well.
-                    kyServerSize = dataGridViewRow.Cells(Column_区分.Name).Size.Width + dataGridViewRow.Cells(Column_申請書.Name).Size.Width + 1
+                    mergedWidth = dataGridViewRow.Cells(Column_区分.Name).Size.Width + dataGridViewRow.Cells(Column_申請書.Name).Size.Width + 1
                 ElseIf e.ColumnIndex = 2 Then
-                    kyServerSize = dataGridViewRow.Cells(Column_申請日.Name).Size.Width
+                    mergedWidth = dataGridViewRow.Cells(Column_申請日.Name).Size.Width
                 ElseIf e.ColumnIndex = 3 Then
                     ' With the designer widths this is 290 + 50 = 340, so the blank 備考 cell covers
                     ' the 選択 button column.
-                    kyServerSize = dataGridViewRow.Cells(Column_備考.Name).Size.Width + dataGridViewRow.Cells(Column_選択.Name).Size.Width
+                    mergedWidth = dataGridViewRow.Cells(Column_備考.Name).Size.Width + dataGridViewRow.Cells(Column_選択.Name).Size.Width
                 End If
 
                 dataGridViewCell.Style.BackColor = GlobalConst.GridHeaderBackColor
                 Dim rect = e.CellBounds
-                rect.Width = kyServerSize
+                rect.Width = mergedWidth
                 ' Shifting up and left by 1 draws over the existing grid lines, so no divider
                 ' shows inside the merged span.
                 rect.X -= 1
