@@ -464,18 +464,18 @@ Public Class EntityController
 
         '取り込み先の判定区分に合わせて、判定区分と異なる時を除外
         '建築確認　Remove
-        If 判定区分 = 1 OrElse entity.判定区分 = 1 Then
+        If 判定区分 = GlobalConst.判定区分.通常 OrElse entity.判定区分 = GlobalConst.判定区分.通常 Then
             doc.XPathSelectElements("計画書/第一面/計画通知").Remove()
         End If
 
         '申請書種別に合わせて、申請書種別と異なる時を除外
         '一般　Remove
-        If 申請書種別 = 1 OrElse entity.申請書種別 = 1 Then
+        If 申請書種別 = GlobalConst.申請書種別.計画書 OrElse entity.申請書種別 = GlobalConst.申請書種別.計画書 Then
             doc.XPathSelectElements("計画書/第一面/計画変更_変更計画書").Remove()
             doc.XPathSelectElements("計画書/第一面/計画変更_軽微変更該当証明申請書").Remove()
         End If
         '確認済証　Remove
-        If 申請書種別 = 3 OrElse entity.申請書種別 = 3 Then
+        If 申請書種別 = GlobalConst.申請書種別.軽微変更該当証明申請書 OrElse entity.申請書種別 = GlobalConst.申請書種別.軽微変更該当証明申請書 Then
             doc.XPathSelectElements("計画書/第六面").Remove()
             doc.XPathSelectElements("計画書/第七面").Remove()
         End If
@@ -485,7 +485,7 @@ Public Class EntityController
         If TypeOf (entity) Is Entity.申請書_計画書 Then
             Dim 計画書 = CType(entity, Entity.申請書_計画書).計画書
             '軽微変更該当に変更計画書ある時軽微変更該当に変更計画書項目移す
-            If 申請書種別 = 2 AndAlso entity.申請書種別 = 3 Then
+            If 申請書種別 = GlobalConst.申請書種別.変更計画書 AndAlso entity.申請書種別 = GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                 ' Read from the document because the element was not removed: neither side is 種別
                 ' 1. The fields are copied into the 軽微変更 section, then 変更計画書 is reset so the data
                 ' is not held twice.
@@ -501,7 +501,7 @@ Public Class EntityController
                 計画書.第一面.計画変更_変更計画書 = New Entity.計画変更_変更計画書
             End If
             '変更計画書に軽微変更該当のデータ置き換え
-            If 申請書種別 = 3 AndAlso entity.申請書種別 = 2 Then
+            If 申請書種別 = GlobalConst.申請書種別.軽微変更該当証明申請書 AndAlso entity.申請書種別 = GlobalConst.申請書種別.変更計画書 Then
                 ' The reverse case copies 軽微変更 into 変更計画書, then resets 軽微変更.
                 Dim 軽微変更 = doc.XPathSelectElement("計画書/第一面/計画変更_軽微変更該当証明申請書")
                 With 計画書.第一面.計画変更_変更計画書
@@ -515,9 +515,9 @@ Public Class EntityController
             End If
 
             '判定対象外からの取込の時、委任状以外の代理者住所を削除
-            If 判定区分 = 1 Then
-                If entity.判定区分 = 2 Then
-                    If entity.申請書種別 <> 3 Then
+            If 判定区分 = GlobalConst.判定区分.通常 Then
+                If entity.判定区分 = GlobalConst.判定区分.計画通知 Then
+                    If entity.申請書種別 <> GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                         With 計画書.第一面
                             .申請者.住所 = String.Empty
                             For Each 申請者 In .その他の申請者

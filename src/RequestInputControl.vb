@@ -109,14 +109,14 @@ Public Class RequestInputControl
                 ' Each type gets its own default delegation flags. Types 2 and 3 also prefill the
                 ' issuing organization from the user settings. Any other type keeps whatever the
                 ' entity already holds.
-                If Me._申請書.基本情報.申請書種別 = 1 Then
+                If Me._申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画書 Then
                     '申請書種別が「計画変更（軽微変更(参考様式２)以外）」の場合
                     計画書.計画書.第二面.備考.建築物の名称 = Me._申請書.物件名
                     計画書.委任状.委任する業務.計画書に関する手続きその他業務全て = True
                     計画書.委任状.委任する業務.軽微変更該当証明申請業務 = False
                     計画書.委任状.委任する業務.その他 = False
 
-                ElseIf Me._申請書.基本情報.申請書種別 = 2 Then
+                ElseIf Me._申請書.基本情報.申請書種別 = GlobalConst.申請書種別.変更計画書 Then
                     '申請書種別が「計画変更（変更計画通知書）」の場合
                     計画書.計画書.第一面.計画変更_変更計画書.適合判定通知書交付者_機関名 = AppSettings.UserConfig.Organization
                     計画書.計画書.第一面.計画変更_変更計画書.適合判定通知書交付者_代表者名 = AppSettings.UserConfig.Representative
@@ -125,7 +125,7 @@ Public Class RequestInputControl
                     計画書.委任状.委任する業務.軽微変更該当証明申請業務 = False
                     計画書.委任状.委任する業務.その他 = False
 
-                ElseIf Me._申請書.基本情報.申請書種別 = 3 Then
+                ElseIf Me._申請書.基本情報.申請書種別 = GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                     '申請書種別が「計画変更（軽微変更(参考様式２)）」の場合
                     計画書.計画書.第一面.計画変更_軽微変更該当証明申請書.適合判定通知書交付者_機関名 = AppSettings.UserConfig.Organization
                     計画書.計画書.第一面.計画変更_軽微変更該当証明申請書.適合判定通知書交付者_代表者名 = AppSettings.UserConfig.Representative
@@ -588,9 +588,9 @@ Public Class RequestInputControl
 
             Dim dialog As MasterDialog = Nothing
             ' Only types 1 to 3 have a print dialog. Other types return without any message.
-            If Me._申請書.基本情報.申請書種別 = 1 OrElse
-               Me._申請書.基本情報.申請書種別 = 2 OrElse
-               Me._申請書.基本情報.申請書種別 = 3 Then
+            If Me._申請書.基本情報.申請書種別 = GlobalConst.申請書種別.計画書 OrElse
+               Me._申請書.基本情報.申請書種別 = GlobalConst.申請書種別.変更計画書 OrElse
+               Me._申請書.基本情報.申請書種別 = GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                 dialog = New 印刷ダイアログ_計画書(tempFilePath)
             Else
                 Exit Sub
@@ -717,11 +717,11 @@ Public Class RequestInputControl
                 End If
             End Using
 
-            If Me._申請書.申請書種別 = 1 Then
+            If Me._申請書.申請書種別 = GlobalConst.申請書種別.計画書 Then
                 '申請書種別が「計画変更（軽微変更(参考様式２)以外）」の場合
                 MenuButtonClick(12)
 
-            ElseIf Me._申請書.申請書種別 = 2 OrElse Me._申請書.申請書種別 = 3 Then
+            ElseIf Me._申請書.申請書種別 = GlobalConst.申請書種別.変更計画書 OrElse Me._申請書.申請書種別 = GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                 '申請書種別が「計画変更（変更計画通知書）」または「計画変更（軽微変更(参考様式２)）」の場合
                 MenuButtonClick(11)
             End If

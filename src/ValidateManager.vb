@@ -557,7 +557,7 @@ Public Class ValidateManager
     Private Function ConvertItemName(ByVal name As String) As String
         If name.IndexOf("申請者") >= 0 Then
             ' The 申請者 label depends on 判定区分 and 申請書種別.
-            If GlobalConst.Get判定区分(_baseInfo.判定区分) = 2 AndAlso _baseInfo.申請書種別 <> 3 Then
+            If GlobalConst.Get判定区分(_baseInfo.判定区分) = GlobalConst.判定区分.計画通知 AndAlso _baseInfo.申請書種別 <> GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                 name = name.Replace("申請者", "通知者官職")
             Else
                 name = name.Replace("申請者", "提出者又は申請者")

@@ -19,8 +19,8 @@ Public Class 入力フォーム_その他の申請者
         If 申請書 Is Nothing Then
             Return control
         End If
-        If 申請書.判定区分 = 2 Then
-            If 申請書.申請書種別 <> 3 Then
+        If 申請書.判定区分 = GlobalConst.判定区分.計画通知 Then
+            If 申請書.申請書種別 <> GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                 control.Label_申請者.Text = "　その他の通知者官職" & CStr(indexNumber)
             Else
                 control.Label_申請者.Text = "　その他の提出者又は申請者" & CStr(indexNumber)

@@ -38,8 +38,8 @@ Public Class 入力フォーム_申請者
             If Me._申請書 IsNot Nothing Then
                 ' Notification labels apply only when 判定区分 is 2 and 申請書種別 is not 3; assigning
                 ' Nothing leaves the current labels unchanged.
-                If Me._申請書.判定区分 = 2 AndAlso
-                    Me._申請書.申請書種別 <> 3 Then
+                If Me._申請書.判定区分 = GlobalConst.判定区分.計画通知 AndAlso
+                    Me._申請書.申請書種別 <> GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                     Me.Label_申請者.Text = "　通知者官職"
                     Me.Label_会社名.Text = "官職名"
                     Me.Button_その他の申請者を入力.Text = "「その他の通知者官職」を入力"

@@ -18,13 +18,13 @@ Public Class 入力フォーム_表紙
             .設計者.氏名 = TextBox_設計者_氏名.Text
             ' Only the section for the current 申請書種別 is read, so text left in the hidden section
             ' is dropped. Type 1 leaves both change records as the new object holds them.
-            If _申請書.申請書種別 = 2 Then
+            If _申請書.申請書種別 = GlobalConst.申請書種別.変更計画書 Then
                 .計画変更_変更計画書.適合判定通知書番号 = TextBox_変更計画_適合判定通知書番号.Text
                 .計画変更_変更計画書.適合判定通知書交付年月日 = JapaneseCalendarControl_変更計画_適合判定通知書交付年月日.GetValue
                 .計画変更_変更計画書.適合判定通知書交付者_代表者名 = TextBox_変更計画_適合判定通知書交付者_代表者名.Text
                 .計画変更_変更計画書.適合判定通知書交付者_機関名 = TextBox_変更計画_適合判定通知書交付者_機関名.Text
                 .計画変更_変更計画書.計画変更の概要 = TextBox_変更計画_計画変更の概要.Text
-            ElseIf _申請書.申請書種別 = 3 Then
+            ElseIf _申請書.申請書種別 = GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                 .計画変更_軽微変更該当証明申請書.適合判定通知書番号 = TextBox_軽微変更_適合判定通知書番号.Text
                 .計画変更_軽微変更該当証明申請書.適合判定通知書交付年月日 = JapaneseCalendarControl_軽微変更_適合判定通知書交付年月日.GetValue
                 .計画変更_軽微変更該当証明申請書.適合判定通知書交付者_代表者名 = TextBox_軽微変更_適合判定通知書交付者_代表者名.Text
@@ -33,8 +33,8 @@ Public Class 入力フォーム_表紙
             End If
             ' This condition must match the one in SetValues that shows Panel_計画通知. Otherwise
             ' hidden fields would be returned, or visible ones ignored.
-            If _申請書.判定区分 = 2 Then
-                If _申請書.申請書種別 <> 3 Then
+            If _申請書.判定区分 = GlobalConst.判定区分.計画通知 Then
+                If _申請書.申請書種別 <> GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                     .計画通知.省エネ計画通知書番号 = TextBox_計画通知_省エネ計画通知書番号.Text
                     .計画通知.省エネ計画通知年月日 = JapaneseCalendarControl_計画通知_省エネ計画通知年月日.GetValue
                 End If
@@ -57,9 +57,9 @@ Public Class 入力フォーム_表紙
             TextBox_設計者_氏名.Text = .設計者.氏名
             ' Visibility is set on every load because the designer starts the change and
             ' plan-notification sections hidden.
-            If _申請書.申請書種別 = 1 Then
+            If _申請書.申請書種別 = GlobalConst.申請書種別.計画書 Then
                 FlowLayoutPanel_計画変更.Visible = False
-            ElseIf _申請書.申請書種別 = 2 Then
+            ElseIf _申請書.申請書種別 = GlobalConst.申請書種別.変更計画書 Then
                 FlowLayoutPanel_計画変更.Visible = True
                 TableLayoutPanel_変更計画.Visible = True
                 TableLayoutPanel_軽微変更.Visible = False
@@ -68,7 +68,7 @@ Public Class 入力フォーム_表紙
                 TextBox_変更計画_適合判定通知書交付者_代表者名.Text = .計画変更_変更計画書.適合判定通知書交付者_代表者名
                 TextBox_変更計画_適合判定通知書交付者_機関名.Text = .計画変更_変更計画書.適合判定通知書交付者_機関名
                 TextBox_変更計画_計画変更の概要.Text = .計画変更_変更計画書.計画変更の概要
-            ElseIf _申請書.申請書種別 = 3 Then
+            ElseIf _申請書.申請書種別 = GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                 FlowLayoutPanel_計画変更.Visible = True
                 TableLayoutPanel_変更計画.Visible = False
                 TableLayoutPanel_軽微変更.Visible = True
@@ -79,8 +79,8 @@ Public Class 入力フォーム_表紙
                 TextBox_軽微変更_適合判定通知書交付者_機関名.Text = .計画変更_軽微変更該当証明申請書.適合判定通知書交付者_機関名
                 TextBox_軽微変更_軽微な変更の概要.Text = .計画変更_軽微変更該当証明申請書.軽微な変更の概要
             End If
-            If _申請書.判定区分 = 2 Then
-                If _申請書.申請書種別 <> 3 Then
+            If _申請書.判定区分 = GlobalConst.判定区分.計画通知 Then
+                If _申請書.申請書種別 <> GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                     Panel_計画通知.Visible = True
                     TextBox_計画通知_省エネ計画通知書番号.Text = .計画通知.省エネ計画通知書番号
                     JapaneseCalendarControl_計画通知_省エネ計画通知年月日.SetValue(.計画通知.省エネ計画通知年月日)

@@ -139,7 +139,7 @@ Public Class 申請書新規作成ダイアログ
                 ' Only type 1 is limited to one per property and category. A match needs both the
                 ' category, via GlobalConst.Get判定区分, and the type to be equal. Other types can be
                 ' added repeatedly.
-                If 申請書種別 = 1 Then
+                If 申請書種別 = GlobalConst.申請書種別.計画書 Then
                     ' 同じ物件に同じ申請書を複数作成しない
                     If indexFileController.Get物件(Me._物件ID).Elements("申請書").Any(Function(p) GlobalConst.Get判定区分(p.<判定区分>.Value) = 判定区分 AndAlso CommonTools.ValInt(p.<申請書種別>.Value) = 申請書種別) = True Then
                         MessageBox.Show(String.Format("{0}の複数作成は出来ません。", Me.ComboBox_申請書種別.Text), Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

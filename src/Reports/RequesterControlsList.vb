@@ -387,7 +387,7 @@ Namespace Reports
             For Each item As ManageSection In Me.ToList().Where(Function(r) r.IsActive)
                 ' Example: the third active block (cnt 2) with the 0.6 step lands at 0.2 + 1.2 =
                 ' 1.4.
-                If 判定区分 = 1 OrElse 申請書種別 = 3 Then
+                If 判定区分 = GlobalConst.判定区分.通常 OrElse 申請書種別 = GlobalConst.申請書種別.軽微変更該当証明申請書 Then
                     If RequesterCount < 6 Then
                         item.YLocation = locationY + (0.6F * cnt)
                     Else
