@@ -111,12 +111,7 @@ Public Class ExcelLibrary
             xlBook.SaveAs(fileName)
         End If
 
-        xlBook.Close()
-        NAR(xlBook)
-        xlBook = Nothing
-        xlApp.Quit()
-        NAR(xlApp)
-        xlApp = Nothing
+        ExcelClose()
 
     End Sub
 
