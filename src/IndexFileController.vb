@@ -344,7 +344,7 @@ Public Class IndexFileController
     Public Function Check物件名(ByVal 物件名 As String, Optional ByVal 物件ID As String = "") As Boolean
         ' This is an exact name match, unlike the partial matching in Search物件, and the given 物件ID
         ' is excluded from the check.
-        Return _doc.Descendants("物件").Where(Function(x) x.<物件名>.Value = 物件名 AndAlso x.<物件ID>.Value <> 物件ID).Count() > 0
+        Return _doc.Descendants("物件").Any(Function(x) x.<物件名>.Value = 物件名 AndAlso x.<物件ID>.Value <> 物件ID)
     End Function
 
     ''' <summary>
