@@ -371,6 +371,13 @@ Public Class オプションダイアログ
                                     "物件データインポート", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
+                ' Every entry must land inside the temp folder. A name with parent-folder parts
+                ' stops the import before anything is extracted.
+                If zipfile.EntryFileNames.Any(Function(name) IsInsideFolder(tempPath, Path.Combine(tempPath, name)) = False) Then
+                    MessageBox.Show("インポートファイルのデータが正しくありません。", _
+                                    "物件データインポート", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Exit Sub
+                End If
 
                 ' OK、解凍
                 zipfile.ExtractAll(tempPath)
