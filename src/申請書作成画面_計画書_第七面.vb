@@ -221,7 +221,7 @@ Public Class 申請書作成画面_計画書_第七面
         End Try
     End Sub
 
-    Private Sub DataGridView_住戸選択_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_住戸選択.CellClick, DataGridView_住戸選択.CellClick
+    Private Sub DataGridView_住戸選択_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_住戸選択.CellClick
         Try
             'ヘッダ等は処理しない
             If e.RowIndex < 0 Then Return
