@@ -377,6 +377,9 @@ Public Class IndexFileController
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function Lock物件(ByVal 物件ID As String) As LockResult
+        ' Another process may have locked or changed the file since this controller read it, so
+        ' the lock is checked and saved against the file as it is now.
+        If File.Exists(_filePath) Then _doc = XDocument.Load(_filePath)
         Dim target As XElement = _doc.XPathSelectElement(String.Format("//物件[物件ID='{0}']", 物件ID))
 
         If target Is Nothing Then

@@ -323,8 +323,10 @@ Public Class ApplicationTests
         Dim app = NewApplication("他ロック")
         Save(app)
         Dim index As New IndexFileController
+        Dim readBefore As New IndexFileController
         index.Get物件(app.物件ID).SetAttributeValue("LockID", Guid.NewGuid().ToString())
         index.Save()
+        Assert.Equal(IndexFileController.LockResult.Locked, readBefore.Lock物件(app.物件ID))
 
         Dim other As New IndexFileController
         Assert.Equal(IndexFileController.LockResult.Locked, other.CheckLocked物件(app.物件ID))
