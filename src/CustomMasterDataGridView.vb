@@ -378,9 +378,8 @@ Public Class CustomMasterDataGridView
 
         Dim xml As String = _XmlFilePath
         If System.IO.File.Exists(xml) Then
-            SetXmltbl = CType(Me.DataSource, DataSet).Tables(0)
-            Dim sw As New XmlTextWriter(xml, GlobalConst.ApplicationDefalutEncoding)
-            ' The table is renamed so its rows are written under the configured element name.
+            SetXmltbl = CType(Me.DataSource, DataSet).Tables(_XmlTableName)
+            ' The configured name is the element name that the rows are written under.
             SetXmltbl.TableName = _XmlTableName
             Dim rc As DataRowCollection = SetXmltbl.Rows
             '削除した行をカット
@@ -427,12 +426,14 @@ Public Class CustomMasterDataGridView
                 Next
             Next
             ' The output is indented, with an XML declaration in
-            ' GlobalConst.ApplicationDefalutEncoding.
-            sw.Formatting = Formatting.Indented
-            sw.WriteStartDocument()
-            SetXmltbl.WriteXml(sw)
-            sw.WriteEndDocument()
-            sw.Close()
+            ' GlobalConst.ApplicationDefalutEncoding. The file is opened, and so emptied, only
+            ' once the rows are ready, and it is closed even when writing fails.
+            Using sw As New XmlTextWriter(xml, GlobalConst.ApplicationDefalutEncoding)
+                sw.Formatting = Formatting.Indented
+                sw.WriteStartDocument()
+                SetXmltbl.WriteXml(sw)
+                sw.WriteEndDocument()
+            End Using
             Dim abc As DataTable = SetXmltbl.Clone
         End If
     End Sub
